@@ -1,0 +1,4 @@
+Partial Public Class MBACalc
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class MBACalc
+    Inherits System.Windows.Forms.Form
+
+
+End Class

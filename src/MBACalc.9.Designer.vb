@@ -1,0 +1,4 @@
+Partial Class MBACalc
+    Inherits System.Windows.Forms.Form
+
+End Class
