@@ -1,4 +1,0 @@
-Partial Public Class MBACalc
-    Inherits System.Windows.Forms.Form
-
-End Class

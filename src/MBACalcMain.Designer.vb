@@ -1,4 +1,0 @@
-Partial Class MBACalc
-    Inherits System.Windows.Forms.Form
-
-End Class
