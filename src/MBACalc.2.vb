@@ -346,4 +346,407 @@ Partial Public Class MBACalc
         System.Diagnostics.Process.Start("C:\Elvetia\ad.htm")
     End Sub
 
+    ''' <summary>
+    ''' Net working capital = inventory + accounts receivable + other current assets less accounts
+    ''' payable and other current liabilities: 100 + 50 + 25 - 40 - 35 gives $100.00.
+    ''' </summary>
+    Private Sub btntxtNWC1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btntxtNWC1.Click
+        If txtInventory1.Text = "" Or txtAcctsRec1.Text = "" Or txtOAssets1.Text = "" Or txtAcctsPayable1.Text = "" Or txtOCLiabilities1.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtInventory1.Text) Or Not IsNumeric(txtAcctsRec1.Text) Or Not IsNumeric(txtOAssets1.Text) Or Not IsNumeric(txtAcctsPayable1.Text) Or Not IsNumeric(txtOCLiabilities1.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strInventory As Double
+        Dim strAcctsRec As Double
+        Dim strOAssets As Double
+        Dim strAcctsPayable As Double
+        Dim strOCLiabilities As Double
+        strInventory = CDbl(txtInventory1.Text)
+        strAcctsRec = CDbl(txtAcctsRec1.Text)
+        strOAssets = CDbl(txtOAssets1.Text)
+        strAcctsPayable = CDbl(txtAcctsPayable1.Text)
+        strOCLiabilities = CDbl(txtOCLiabilities1.Text)
+        Dim nWC As Double
+        nWC = CDbl(CStr(strInventory + strAcctsRec + strOAssets - strAcctsPayable - strOCLiabilities))
+        lblNWC1.Text = nWC.ToString("c")
+    End Sub
+
+    ''' <summary>
+    ''' Free cash flow = EBIT x (1 - tax rate) + depreciation + non-cash charges - capital
+    ''' expenditure - change in working capital: 200 x 0.7 + 30 + 10 - 50 - 20 gives $110.00.
+    ''' </summary>
+    Private Sub btnFreeCashFlow_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFreeCashFlow.Click
+        If txtEBIT22.Text = "" Or txtTaXRate3.Text = "" Or txtDepreciation2.Text = "" Or txtNonCash2.Text = "" Or txtCapEx2.Text = "" Or txtChangCashFlow2.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtEBIT22.Text) Or Not IsNumeric(txtTaXRate3.Text) Or Not IsNumeric(txtDepreciation2.Text) Or Not IsNumeric(txtNonCash2.Text) Or Not IsNumeric(txtCapEx2.Text) Or Not IsNumeric(txtChangCashFlow2.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strEBIT As Double
+        Dim strTaxRate As Double
+        Dim strDepreciation As Double
+        Dim strNonCash As Double
+        Dim strCapEx As Double
+        Dim strChangCashFlow As Double
+        strEBIT = CDbl(txtEBIT22.Text)
+        strTaxRate = CDbl(txtTaXRate3.Text)
+        strDepreciation = CDbl(txtDepreciation2.Text)
+        strNonCash = CDbl(txtNonCash2.Text)
+        strCapEx = CDbl(txtCapEx2.Text)
+        strChangCashFlow = CDbl(txtChangCashFlow2.Text)
+        Dim fCF As Double
+        fCF = CDbl(CStr(strEBIT * (1 - strTaxRate) + strDepreciation + strNonCash - strCapEx - strChangCashFlow))
+        lblFreeCashFLow2.Text = fCF.ToString("c")
+    End Sub
+
+    ''' <summary>
+    ''' Operating cash flow = (1 - tax rate) x (revenue - expenses) - investments + tax rate x
+    ''' depreciation: 0.7 x (1000 - 600) - 100 + 0.3 x 50 gives $195.00.
+    ''' </summary>
+    Private Sub btnOperatingCashFlow3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOperatingCashFlow3.Click
+        If txtTax3.Text = "" Or txtRevenue3.Text = "" Or txtExpense3.Text = "" Or txtInvestments3.Text = "" Or txtDepreciation3.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtTax3.Text) Or Not IsNumeric(txtRevenue3.Text) Or Not IsNumeric(txtExpense3.Text) Or Not IsNumeric(txtInvestments3.Text) Or Not IsNumeric(txtDepreciation3.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strTax As Double
+        Dim strRevenue As Double
+        Dim strExpense As Double
+        Dim strInvestments As Double
+        Dim strDepreciation As Double
+        strTax = CDbl(txtTax3.Text)
+        strRevenue = CDbl(txtRevenue3.Text)
+        strExpense = CDbl(txtExpense3.Text)
+        strInvestments = CDbl(txtInvestments3.Text)
+        strDepreciation = CDbl(txtDepreciation3.Text)
+        Dim oCF As Double
+        oCF = CDbl(CStr((1 - strTax) * (strRevenue - strExpense) - strInvestments + strTax * strDepreciation))
+        lblOperatingCashFlow3.Text = oCF.ToString("c")
+    End Sub
+
+    ''' <summary>
+    ''' Straight-line depreciation a year = amount / years: 1000 over 4 years gives $250.00.
+    ''' </summary>
+    Private Sub btnDepreciatedAmount5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDepreciatedAmount5.Click
+        If txtExpAmt5.Text = "" Or txtYear5.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtExpAmt5.Text) Or Not IsNumeric(txtYear5.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strExpAmt As Double
+        Dim strYear As Double
+        strExpAmt = CDbl(txtExpAmt5.Text)
+        strYear = CDbl(txtYear5.Text)
+        Dim dA As Double
+        ' Zero years makes the divisor zero.
+        dA = CDbl(CStr(strExpAmt / strYear))
+        lblDepreciatedAmount5.Text = dA.ToString("c")
+    End Sub
+
+    ''' <summary>
+    ''' Tax shield = depreciation x tax rate: 200 at 0.3 gives $60.00.
+    ''' </summary>
+    Private Sub btnTaxShield6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTaxShield6.Click
+        If txtDepreciation6.Text = "" Or txtTaxRate6.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtDepreciation6.Text) Or Not IsNumeric(txtTaxRate6.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strDepreciation As Double
+        Dim strTaxRate As Double
+        strDepreciation = CDbl(txtDepreciation6.Text)
+        strTaxRate = CDbl(txtTaxRate6.Text)
+        Dim tS As Double
+        tS = CDbl(CStr(strDepreciation * strTaxRate))
+        lblTaxShield6.Text = tS.ToString("c")
+    End Sub
+
+    ''' <summary>
+    ''' Present value of a terminal value = TV / (1 + r) ^ (t - 1): 1210 at 0.1 in year 3 gives
+    ''' 1210 / 1.21 = $1,000.00.
+    ''' </summary>
+    Private Sub btnTerminalValue3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTerminalValue3.Click
+        If txtTV3.Text = "" Or txtDiscountRate3.Text = "" Or txtYearTerminated3.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtTV3.Text) Or Not IsNumeric(txtDiscountRate3.Text) Or Not IsNumeric(txtYearTerminated3.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strTV As Double
+        Dim strDiscountRate As Double
+        Dim strYearTerminated As Double
+        strTV = CDbl(txtTV3.Text)
+        strDiscountRate = CDbl(txtDiscountRate3.Text)
+        strYearTerminated = CDbl(txtYearTerminated3.Text)
+        Dim pvTV As Double
+        pvTV = CDbl(CStr(strTV / (1 + strDiscountRate) ^ (strYearTerminated - 1)))
+        lblTerminalValue3.Text = pvTV.ToString("c")
+    End Sub
+
+    ''' <summary>
+    ''' Real discount rate = (1 + nominal rate) / (1 + inflation rate) - 1: 0.1 nominal and 0.0476
+    ''' inflation give about "5.00 %". The button is named txtDivident4 on the form.
+    ''' </summary>
+    Private Sub txtDivident4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDivident4.Click
+        If txtRnominal2.Text = "" Or txtRinflation2.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtRnominal2.Text) Or Not IsNumeric(txtRinflation2.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strRnominal As Double
+        Dim strRinflation As Double
+        strRnominal = CDbl(txtRnominal2.Text)
+        strRinflation = CDbl(txtRinflation2.Text)
+        Dim rR As Double
+        rR = CDbl(CStr((1 + strRnominal) / (1 + strRinflation) - 1))
+        Label6.Text = Format(rR, "###,#0.00 %")
+    End Sub
+
+    ''' <summary>
+    ''' Payout ratio = annual dividend / earnings per share: 2 of 5 gives "40.00 %".
+    ''' </summary>
+    Private Sub btnDividenPayoutRatio_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDividenPayoutRatio.Click
+        If txtAnnualDividend.Text = "" Or txtEarningsPerShare.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtAnnualDividend.Text) Or Not IsNumeric(txtEarningsPerShare.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strAnnualDividend As Double
+        Dim strEarningsPerShare As Double
+        strAnnualDividend = CDbl(txtAnnualDividend.Text)
+        strEarningsPerShare = CDbl(txtEarningsPerShare.Text)
+        Dim pR As Double
+        pR = CDbl(CStr(strAnnualDividend / strEarningsPerShare))
+        lblPayoutRatio.Text = Format(pR, "###,#0.00 %")
+    End Sub
+
+    ''' <summary>
+    ''' Dividend cover = earnings per share / dividend per share, the inverse of the payout ratio:
+    ''' 5 over 2 shows "2.50".
+    ''' </summary>
+    Private Sub btnDividendCover_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDividendCover.Click
+        If txtDividendCoverEPS.Text = "" Or txtDividendCoverDPS.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtDividendCoverEPS.Text) Or Not IsNumeric(txtDividendCoverDPS.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strEPS As Double
+        Dim strDPS As Double
+        strEPS = CDbl(txtDividendCoverEPS.Text)
+        strDPS = CDbl(txtDividendCoverDPS.Text)
+        Dim dC As Double
+        dC = CDbl(CStr(strEPS / strDPS))
+        lblDividendCover.Text = Format(dC, "###,#0.00 ")
+    End Sub
+
+    ''' <summary>
+    ''' Rate of return on a stock = (dividend + current market value - beginning market value) /
+    ''' beginning market value: 2 + 110 - 100 over 100 gives "12.00 %".
+    ''' </summary>
+    Private Sub btnRateOFReturn4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRateOFReturn4.Click
+        If txtDiv4.Text = "" Or txtCMarket4.Text = "" Or txtBMarket4.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtDiv4.Text) Or Not IsNumeric(txtCMarket4.Text) Or Not IsNumeric(txtBMarket4.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strDiv As Double
+        Dim strCMarket As Double
+        Dim strBMarket As Double
+        strDiv = CDbl(txtDiv4.Text)
+        strCMarket = CDbl(txtCMarket4.Text)
+        strBMarket = CDbl(txtBMarket4.Text)
+        Dim rOR As Double
+        rOR = CDbl(CStr((strDiv + strCMarket - strBMarket) / strBMarket))
+        lblRateOFReturn4.Text = Format(rOR, "###,#0.00 %")
+    End Sub
+
+    ''' <summary>
+    ''' Capital allocation line: E(Rp) = Rf + (E(Ri) - Rf) / sdi x sdp. Rf 0.05, E(Ri) 0.13, sdi 0.2
+    ''' and sdp 0.1 give 0.05 + 0.08 / 0.2 x 0.1 = "9.00 %".
+    ''' </summary>
+    Private Sub btnPortfolioReturn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPortfolioReturn.Click
+        If txtRf1.Text = "" Or txtERi1.Text = "" Or txtSDi.Text = "" Or txtSDp.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtRf1.Text) Or Not IsNumeric(txtERi1.Text) Or Not IsNumeric(txtSDi.Text) Or Not IsNumeric(txtSDp.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strRf As Double
+        Dim strERi As Double
+        Dim strSDi As Double
+        Dim strSDp As Double
+        strRf = CDbl(txtRf1.Text)
+        strERi = CDbl(txtERi1.Text)
+        strSDi = CDbl(txtSDi.Text)
+        strSDp = CDbl(txtSDp.Text)
+        Dim eRp As Double
+        eRp = CDbl(CStr(strRf + (strERi - strRf) / strSDi * strSDp))
+        lblPortfolioReturn1.Text = Format(eRp, "###,#0.00 %")
+    End Sub
+
+    ''' <summary>
+    ''' Security market line: E(Ri) = Rf + Beta x (E(Rm) - Rf). Rf 0.04, beta 1.5 and E(Rm) 0.1 give
+    ''' 0.04 + 1.5 x 0.06 = "13.00 %".
+    ''' </summary>
+    Private Sub btnExpectedRate2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnExpectedRate2.Click
+        If txtRf2.Text = "" Or txtBeta2.Text = "" Or txtRm2.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtRf2.Text) Or Not IsNumeric(txtBeta2.Text) Or Not IsNumeric(txtRm2.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strRf As Double
+        Dim strBeta As Double
+        Dim strRm As Double
+        strRf = CDbl(txtRf2.Text)
+        strBeta = CDbl(txtBeta2.Text)
+        strRm = CDbl(txtRm2.Text)
+        Dim eRi As Double
+        eRi = CDbl(CStr(strRf + strBeta * (strRm - strRf)))
+        lblExpectedRate2.Text = Format(eRi, "###,#0.00 %")
+    End Sub
+
+    ''' <summary>
+    ''' Taxable equivalent yield = tax-free rate / (1 - tax bracket): 0.06 in the 0.4 bracket gives
+    ''' "10.00 %".
+    ''' </summary>
+    Private Sub btnTXEquivalent_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTXEquivalent.Click
+        If txtTFRAte.Text = "" Or txtTXbracket.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtTFRAte.Text) Or Not IsNumeric(txtTXbracket.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strTFRate As Double
+        Dim strTXbracket As Double
+        strTFRate = CDbl(txtTFRAte.Text)
+        strTXbracket = CDbl(txtTXbracket.Text)
+        Dim tEY As Double
+        ' A bracket of exactly 1 makes the divisor zero.
+        tEY = CDbl(CStr(strTFRate / (1 - strTXbracket)))
+        lblTXEquivalent.Text = Format(tEY, "###,#0.00 %")
+    End Sub
+
+    ''' <summary>
+    ''' Tax-free equivalent rate = rate of return x (1 - tax bracket), the inverse of the one above:
+    ''' 0.1 in the 0.4 bracket gives "6.00 %".
+    ''' </summary>
+    Private Sub btnTXFreeEqvRate2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTXFreeEqvRate2.Click
+        If txtROR2.Text = "" Or txtTXbracket2.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtROR2.Text) Or Not IsNumeric(txtTXbracket2.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strROR As Double
+        Dim strTXbracket As Double
+        strROR = CDbl(txtROR2.Text)
+        strTXbracket = CDbl(txtTXbracket2.Text)
+        Dim tFR As Double
+        tFR = CDbl(CStr(strROR * (1 - strTXbracket)))
+        lblTXFreeEqvRate2.Text = Format(tFR, "###,#0.00 %")
+    End Sub
+
+    ''' <summary>
+    ''' Coupon payment = coupon rate x face value: 0.05 of 1000 gives $50.00.
+    ''' </summary>
+    Private Sub btnCouponPmt3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCouponPmt3.Click
+        If txtCouponRate3.Text = "" Or txtBondValue3.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtCouponRate3.Text) Or Not IsNumeric(txtBondValue3.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strCouponRate As Double
+        Dim strBondValue As Double
+        strCouponRate = CDbl(txtCouponRate3.Text)
+        strBondValue = CDbl(txtBondValue3.Text)
+        Dim cP As Double
+        cP = CDbl(CStr(strCouponRate * strBondValue))
+        lblCouponPmt3.Text = cP.ToString("c")
+    End Sub
+
+    ''' <summary>
+    ''' Current yield = coupon payment / current bond price: 50 on a price of 800 gives "6.25 %".
+    ''' </summary>
+    Private Sub btnCurrentBondYield_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCurrentBondYield.Click
+        If txtCouponPayment.Text = "" Or txtBondValue.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtCouponPayment.Text) Or Not IsNumeric(txtBondValue.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strCouponPayment As Double
+        Dim strBondValue As Double
+        strCouponPayment = CDbl(txtCouponPayment.Text)
+        strBondValue = CDbl(txtBondValue.Text)
+        Dim cY As Double
+        cY = CDbl(CStr(strCouponPayment / strBondValue))
+        lblCurrentBondYield.Text = Format(cY, "###,#0.00 %")
+    End Sub
+
+    ''' <summary>
+    ''' Bond equivalent of an option's strike = strike / (1 + risk-free rate) ^ years: 121 at 0.1 for
+    ''' 2 years gives $100.00.
+    ''' </summary>
+    Private Sub btnBondEquivalent2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBondEquivalent2.Click
+        If txtStrike2.Text = "" Or txtRFOptions2.Text = "" Or txtYearsOption2.Text = "" Then
+            MsgBox("Fill in all fields")
+            Exit Sub
+        End If
+        If Not IsNumeric(txtStrike2.Text) Or Not IsNumeric(txtRFOptions2.Text) Or Not IsNumeric(txtYearsOption2.Text) Then
+            MsgBox("Enter Numbers only")
+            Exit Sub
+        End If
+        Dim strStrike As Double
+        Dim strRF As Double
+        Dim strYears As Double
+        strStrike = CDbl(txtStrike2.Text)
+        strRF = CDbl(txtRFOptions2.Text)
+        strYears = CDbl(txtYearsOption2.Text)
+        Dim bE As Double
+        bE = CDbl(CStr(strStrike / (1 + strRF) ^ strYears))
+        lblBondValue2.Text = bE.ToString("c")
+    End Sub
+
 End Class

@@ -74,23 +74,36 @@ Public Class FormTests
         Assert.NotNull(form.Icon)
     End Sub
 
-    <Fact>
-    Public Sub SellingPriceFromCostAndGrossMargin()
-        Assert.Null(Press("btnSellingPrice", "txtCost", "60", "txtGrossMargin", "0.4"))
-        Assert.Equal("$100.00", Shows("lblSellingPrice"))
-    End Sub
-
-    <Fact>
-    Public Sub EmptyFieldAsksToFillInAllFieldsAndKeepsTheResult()
-        Dim before = Shows("lblSellingPrice")
-        Assert.Equal("Fill in all fields", Press("btnSellingPrice", "txtCost", "", "txtGrossMargin", "0.4"))
-        Assert.Equal(before, Shows("lblSellingPrice"))
+    <Theory>
+    <InlineData("btnSellingPrice", "lblSellingPrice", "$100.00", "txtCost", "60", "txtGrossMargin", "0.4")>
+    <InlineData("btntxtNWC1", "lblNWC1", "$100.00", "txtInventory1", "100", "txtAcctsRec1", "50", "txtOAssets1", "25", "txtAcctsPayable1", "40", "txtOCLiabilities1", "35")>
+    <InlineData("btnFreeCashFlow", "lblFreeCashFLow2", "$110.00", "txtEBIT22", "200", "txtTaXRate3", "0.3", "txtDepreciation2", "30", "txtNonCash2", "10", "txtCapEx2", "50", "txtChangCashFlow2", "20")>
+    <InlineData("btnOperatingCashFlow3", "lblOperatingCashFlow3", "$195.00", "txtTax3", "0.3", "txtRevenue3", "1000", "txtExpense3", "600", "txtInvestments3", "100", "txtDepreciation3", "50")>
+    <InlineData("btnDepreciatedAmount5", "lblDepreciatedAmount5", "$250.00", "txtExpAmt5", "1000", "txtYear5", "4")>
+    <InlineData("btnTaxShield6", "lblTaxShield6", "$60.00", "txtDepreciation6", "200", "txtTaxRate6", "0.3")>
+    <InlineData("btnTerminalValue3", "lblTerminalValue3", "$1,000.00", "txtTV3", "1210", "txtDiscountRate3", "0.1", "txtYearTerminated3", "3")>
+    <InlineData("txtDivident4", "Label6", "5.00 %", "txtRnominal2", "0.1", "txtRinflation2", "0.0476")>
+    <InlineData("btnDividenPayoutRatio", "lblPayoutRatio", "40.00 %", "txtAnnualDividend", "2", "txtEarningsPerShare", "5")>
+    <InlineData("btnDividendCover", "lblDividendCover", "2.50 ", "txtDividendCoverEPS", "5", "txtDividendCoverDPS", "2")>
+    <InlineData("btnRateOFReturn4", "lblRateOFReturn4", "12.00 %", "txtDiv4", "2", "txtCMarket4", "110", "txtBMarket4", "100")>
+    <InlineData("btnPortfolioReturn", "lblPortfolioReturn1", "9.00 %", "txtRf1", "0.05", "txtERi1", "0.13", "txtSDi", "0.2", "txtSDp", "0.1")>
+    <InlineData("btnExpectedRate2", "lblExpectedRate2", "13.00 %", "txtRf2", "0.04", "txtBeta2", "1.5", "txtRm2", "0.1")>
+    <InlineData("btnTXEquivalent", "lblTXEquivalent", "10.00 %", "txtTFRAte", "0.06", "txtTXbracket", "0.4")>
+    <InlineData("btnTXFreeEqvRate2", "lblTXFreeEqvRate2", "6.00 %", "txtROR2", "0.1", "txtTXbracket2", "0.4")>
+    <InlineData("btnCouponPmt3", "lblCouponPmt3", "$50.00", "txtCouponRate3", "0.05", "txtBondValue3", "1000")>
+    <InlineData("btnCurrentBondYield", "lblCurrentBondYield", "6.25 %", "txtCouponPayment", "50", "txtBondValue", "800")>
+    <InlineData("btnBondEquivalent2", "lblBondValue2", "$100.00", "txtStrike2", "121", "txtRFOptions2", "0.1", "txtYearsOption2", "2")>
+    Public Sub CalculateShowsTheResult(button As String, label As String, expected As String, ParamArray fields() As String)
+        Assert.Null(Press(button, fields))
+        Assert.Equal(expected, Shows(label))
+        Assert.Equal("Fill in all fields", Press(button, fields(0), ""))
+        Assert.Equal(expected, Shows(label))
     End Sub
 
     <Fact>
     Public Sub LettersAskForNumbersOnlyAndKeepTheResult()
-        Dim before = Shows("lblSellingPrice")
-        Assert.Equal("Enter Numbers only", Press("btnSellingPrice", "txtCost", "sixty", "txtGrossMargin", "0.4"))
-        Assert.Equal(before, Shows("lblSellingPrice"))
+        Press("btnSellingPrice", "txtCost", "60", "txtGrossMargin", "0.4")
+        Assert.Equal("Enter Numbers only", Press("btnSellingPrice", "txtCost", "sixty"))
+        Assert.Equal("$100.00", Shows("lblSellingPrice"))
     End Sub
 End Class
