@@ -749,4 +749,76 @@ Partial Public Class MBACalc
         lblBondValue2.Text = bE.ToString("c")
     End Sub
 
+    Private Sub btnMarkupRuleOfThumbHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMarkupRuleOfThumbHelp.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\MarkupRuleOfThumb.htm")
+    End Sub
+
+    Private Sub btnBreakeven_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBreakeven.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BreakEvenAnalysis.csv")
+    End Sub
+
+    Private Sub btnRoiGrossContributions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRoiGrossContributions.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\RoiGrossContributions.csv")
+    End Sub
+
+    Private Sub btnLeverage2Ratio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeverage2Ratio.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\LeverageRatios.csv")
+    End Sub
+
+    Private Sub Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Help.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\TerminalValue.csv")
+    End Sub
+
+    Private Sub brnDividendCoverHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brnDividendCoverHelp.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\DividendCover.htm")
+    End Sub
+
+    Private Sub btnJensenSharpe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJensenSharpe.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\JensenSharpe.csv")
+    End Sub
+
+    Private Sub btnHelpJensen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelpJensen.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\JensenSharpe.htm")
+    End Sub
+
+    Private Sub btnBetaSDRegression_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBetaSDRegression.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BetaRegression.csv")
+    End Sub
+
+    Private Sub btnHelpRegression_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelpRegression.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\Regression.htm")
+    End Sub
+
+    Private Sub btnPortfolioRegressionAnalysis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPortfolioRegressionAnalysis.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\RegressionAnalysis.csv")
+    End Sub
+
+    Private Sub btnBondTaxEquivalent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBondTaxEquivalent.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\TaxEquivalentYield.htm")
+    End Sub
+
+    Private Sub btnBondAnnualInterest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBondAnnualInterest.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BondAnnualCoupon.csv")
+    End Sub
+
+    Private Sub btnHelpBondAnnualInterest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelpBondAnnualInterest.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BondValue.htm")
+    End Sub
+
+    Private Sub btnBondSemiAnnualInterest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBondSemiAnnualInterest.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BondSemiAnnualCoupon.csv")
+    End Sub
+
+    Private Sub btnYTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYTM.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BondYieldToMaturity.csv")
+    End Sub
+
+    Private Sub btnGoalseek_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGoalseek.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\IrrGoalSeek.csv")
+    End Sub
+
+    Private Sub btnBondTreasury_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBondTreasury.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\TreasuryBill.csv")
+    End Sub
+
 End Class

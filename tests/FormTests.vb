@@ -66,6 +66,15 @@ Public Class FormTests
         Return Find(label).Text
     End Function
 
+    ''' <summary>Clicks a button whose handler hands a document to Process.Start, which Mono cannot pass
+    ''' to a viewer, and returns the path that the handler gave it.</summary>
+    Private Function Opens(button As String) As String
+        Dim failed = Assert.Throws(Of System.ComponentModel.Win32Exception)(Function() Press(button))
+        Dim handler = New StackTrace(failed).GetFrames().Select(Function(f) f.GetMethod()).First(Function(m) m IsNot Nothing AndAlso m.DeclaringType Is GetType(MBACalc))
+        Dim il = handler.GetMethodBody().GetILAsByteArray()
+        Return handler.Module.ResolveString(BitConverter.ToInt32(il, Array.IndexOf(il, CByte(&H72)) + 1))
+    End Function
+
     <Fact>
     Public Sub FormStartsWithItsFourteenTabs()
         Dim tabs = CType(Find("btnGarmanKohlhagen"), TabControl)
@@ -105,5 +114,51 @@ Public Class FormTests
         Press("btnSellingPrice", "txtCost", "60", "txtGrossMargin", "0.4")
         Assert.Equal("Enter Numbers only", Press("btnSellingPrice", "txtCost", "sixty"))
         Assert.Equal("$100.00", Shows("lblSellingPrice"))
+    End Sub
+
+    <Theory>
+    <InlineData("btnCFOExpenditures", "ad.htm")>
+    <InlineData("btnIntCoverage1", "ad.htm")>
+    <InlineData("btnBurden", "ad.htm")>
+    <InlineData("btnAccountsReceivableTurnover1", "ad.htm")>
+    <InlineData("btnInventoryTurnover2", "ad.htm")>
+    <InlineData("btnlblAveAP3", "ad.htm")>
+    <InlineData("btnDaysOutstanding", "ad.htm")>
+    <InlineData("btnInventoryHeldRatio5", "ad.htm")>
+    <InlineData("btnDaysAccountsPayableOutstanding6", "ad.htm")>
+    <InlineData("btnROA1", "ad.htm")>
+    <InlineData("btnGrossMarginRatio2", "ad.htm")>
+    <InlineData("btnProfitMarginRatio", "ad.htm")>
+    <InlineData("btnROCE4", "ad.htm")>
+    <InlineData("btnEarningsPerShare5", "ad.htm")>
+    <InlineData("btnPresentValue1", "ad.htm")>
+    <InlineData("btnFutureValue2", "ad.htm")>
+    <InlineData("btnlblPerpetuity3", "ad.htm")>
+    <InlineData("btnAmount4", "ad.htm")>
+    <InlineData("btnPVAnnuity5", "ad.htm")>
+    <InlineData("btnAnnuityAmount6", "ad.htm")>
+    <InlineData("btnPerpetuityGrowing7", "ad.htm")>
+    <InlineData("btnNPV8", "ad.htm")>
+    <InlineData("btnMarkupRuleOfThumbHelp", "MarkupRuleOfThumb.htm")>
+    <InlineData("btnBreakeven", "BreakEvenAnalysis.csv")>
+    <InlineData("btnRoiGrossContributions", "RoiGrossContributions.csv")>
+    <InlineData("btnLeverage2Ratio", "LeverageRatios.csv")>
+    <InlineData("Help", "TerminalValue.csv")>
+    <InlineData("brnDividendCoverHelp", "DividendCover.htm")>
+    <InlineData("btnJensenSharpe", "JensenSharpe.csv")>
+    <InlineData("btnHelpJensen", "JensenSharpe.htm")>
+    <InlineData("btnBetaSDRegression", "BetaRegression.csv")>
+    <InlineData("btnHelpRegression", "Regression.htm")>
+    <InlineData("btnPortfolioRegressionAnalysis", "RegressionAnalysis.csv")>
+    <InlineData("btnBondTaxEquivalent", "TaxEquivalentYield.htm")>
+    <InlineData("btnBondAnnualInterest", "BondAnnualCoupon.csv")>
+    <InlineData("btnHelpBondAnnualInterest", "BondValue.htm")>
+    <InlineData("btnBondSemiAnnualInterest", "BondSemiAnnualCoupon.csv")>
+    <InlineData("btnYTM", "BondYieldToMaturity.csv")>
+    <InlineData("btnGoalseek", "IrrGoalSeek.csv")>
+    <InlineData("btnBondTreasury", "TreasuryBill.csv")>
+    Public Sub ButtonOpensItsShippedDocument(button As String, document As String)
+        Assert.Equal("C:\Elvetia\" & document, Opens(button))
+        Assert.True(IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "Elvetia", document)), document)
     End Sub
 End Class
