@@ -821,4 +821,76 @@ Partial Public Class MBACalc
         System.Diagnostics.Process.Start("C:\Elvetia\TreasuryBill.csv")
     End Sub
 
+    Private Sub btnStrategiesCharts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStrategiesCharts.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\CallPutOptions.htm")
+    End Sub
+
+    Private Sub btnStockBond_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStockBond.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\OptionStrategies.htm")
+    End Sub
+
+    Private Sub btnPutCallParity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPutCallParity.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\PutCallParity.htm")
+    End Sub
+
+    Private Sub btnOptionsPayoutMatrix_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOptionsPayoutMatrix.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\OptionPayoutMatrix.htm")
+    End Sub
+
+    Private Sub btnOptionsGreeksHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOptionsGreeksHelp.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\OptionGreeks.htm")
+    End Sub
+
+    Private Sub btnPutCallArbRules_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPutCallArbRules.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\PutCallArbitrage.htm")
+    End Sub
+
+    Private Sub BtnDerivativeWebsitesHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDerivativeWebsitesHelp.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\DerivativeWebsites.htm")
+    End Sub
+
+    Private Sub brnPutCallParity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brnPutCallParity.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BlackScholes.csv")
+    End Sub
+
+    Private Sub btnOptionsCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOptionsCalc.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\OptionStrategies.csv")
+    End Sub
+
+    Private Sub btnOptionsCalc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOptionsCalc2.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\PutCallParity.csv")
+    End Sub
+
+    Private Sub btnOptionGreeks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOptionGreeks.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\OptionGreeks.csv")
+    End Sub
+
+    Private Sub BtnMernton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMernton.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\MertonModel.csv")
+    End Sub
+
+    Private Sub BtnInterestRateSwap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnInterestRateSwap.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\InterestRateSwap.csv")
+    End Sub
+
+    Private Sub btnIndexFutures_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIndexFutures.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\IndexFutures.csv")
+    End Sub
+
+    Private Sub btnWarrant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWarrant.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\WarrantHedging.csv")
+    End Sub
+
+    Private Sub btnSwapEquilibrium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSwapEquilibrium.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\SwapEquilibrium.csv")
+    End Sub
+
+    Private Sub btnOptionsBinomialPricingCRR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOptionsBinomialPricingCRR.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BinomialCRR.csv")
+    End Sub
+
+    Private Sub btnBinomialPricingRiskNeutral_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBinomialPricingRiskNeutral.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BinomialRiskNeutral.csv")
+    End Sub
+
 End Class

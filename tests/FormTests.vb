@@ -157,6 +157,24 @@ Public Class FormTests
     <InlineData("btnYTM", "BondYieldToMaturity.csv")>
     <InlineData("btnGoalseek", "IrrGoalSeek.csv")>
     <InlineData("btnBondTreasury", "TreasuryBill.csv")>
+    <InlineData("btnStrategiesCharts", "CallPutOptions.htm")>
+    <InlineData("btnStockBond", "OptionStrategies.htm")>
+    <InlineData("btnPutCallParity", "PutCallParity.htm")>
+    <InlineData("btnOptionsPayoutMatrix", "OptionPayoutMatrix.htm")>
+    <InlineData("btnOptionsGreeksHelp", "OptionGreeks.htm")>
+    <InlineData("btnPutCallArbRules", "PutCallArbitrage.htm")>
+    <InlineData("BtnDerivativeWebsitesHelp", "DerivativeWebsites.htm")>
+    <InlineData("brnPutCallParity", "BlackScholes.csv")>
+    <InlineData("btnOptionsCalc", "OptionStrategies.csv")>
+    <InlineData("btnOptionsCalc2", "PutCallParity.csv")>
+    <InlineData("btnOptionGreeks", "OptionGreeks.csv")>
+    <InlineData("BtnMernton", "MertonModel.csv")>
+    <InlineData("BtnInterestRateSwap", "InterestRateSwap.csv")>
+    <InlineData("btnIndexFutures", "IndexFutures.csv")>
+    <InlineData("btnWarrant", "WarrantHedging.csv")>
+    <InlineData("btnSwapEquilibrium", "SwapEquilibrium.csv")>
+    <InlineData("btnOptionsBinomialPricingCRR", "BinomialCRR.csv")>
+    <InlineData("btnBinomialPricingRiskNeutral", "BinomialRiskNeutral.csv")>
     Public Sub ButtonOpensItsShippedDocument(button As String, document As String)
         Assert.Equal("C:\Elvetia\" & document, Opens(button))
         Assert.True(IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "Elvetia", document)), document)
