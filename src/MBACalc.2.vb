@@ -893,4 +893,100 @@ Partial Public Class MBACalc
         System.Diagnostics.Process.Start("C:\Elvetia\BinomialRiskNeutral.csv")
     End Sub
 
+    Private Sub btnSpotMaketCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpotMaketCalc.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\SpotMarket.csv")
+    End Sub
+
+    Private Sub btnSpotMaketCalcHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpotMaketCalcHelp.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\SpotMarket.htm")
+    End Sub
+
+    Private Sub btnFisherEffect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFisherEffect.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\FisherEffect.csv")
+    End Sub
+
+    Private Sub BtnFisherEffectHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFisherEffectHelp.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\FisherEffect.htm")
+    End Sub
+
+    Private Sub btnCurrencyRateCalcMSN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCurrencyRateCalcMSN.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\InterestRateParity.csv")
+    End Sub
+
+    Private Sub btnOptionsTransactions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOptionsTransactions.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\OptionsTransactions.csv")
+    End Sub
+
+    Private Sub btnCommodityMarginHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCommodityMarginHelp.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\CommodityMargin.htm")
+    End Sub
+
+    Private Sub btnGarmanKohlhagencalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGarmanKohlhagencalc.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\GarmanKohlhagen.csv")
+    End Sub
+
+    Private Sub btnGarmanKohlhagenCalcHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGarmanKohlhagenCalcHelp.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\GarmanKohlhagen.htm")
+    End Sub
+
+    Private Sub btnForwardForwardFRA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnForwardForwardFRA.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\ForwardRateAgreement.csv")
+    End Sub
+
+    Private Sub btnForwarForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnForwarForward.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\ForwardRateAgreement.htm")
+    End Sub
+
+    Private Sub btnEconomicsFormula_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEconomicsFormula.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\EconomicsFormulas.htm")
+    End Sub
+
+    Private Sub btnEconomicsTotalCost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEconomicsTotalCost.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\TotalCost.csv")
+    End Sub
+
+    Private Sub btnPriceElasticity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPriceElasticity.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\PriceElasticity.csv")
+    End Sub
+
+    Private Sub btnPriceElasticityHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPriceElasticityHelp.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\PriceElasticity.htm")
+    End Sub
+
+    Private Sub btnEconomicsSpreadsheetACMC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEconomicsSpreadsheetACMC.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\CostIncomeStatement.csv")
+    End Sub
+
+    Private Sub btnEconomicsQBE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEconomicsQBE.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BreakEvenOperatingLeverage.csv")
+    End Sub
+
+    Private Sub btnEconomicsQbeDolHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEconomicsQbeDolHelp.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BreakEvenOperatingLeverage.htm")
+    End Sub
+
+    Private Sub btnEconomicsBECalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEconomicsBECalc.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\BreakEvenCalculator.csv")
+    End Sub
+
+    Private Sub btnEconomicsEOLCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEconomicsEOLCalc.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\OperatingLeverage.csv")
+    End Sub
+
+    Private Sub btnEconomicsMonopolyPricing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEconomicsMonopolyPricing.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\PricingPower.csv")
+    End Sub
+
+    Private Sub brnPriceDescrimination_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brnPriceDescrimination.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\PriceDiscrimination.csv")
+    End Sub
+
+    Private Sub btnEconomicsLerner_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEconomicsLerner.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\LernerIndex.csv")
+    End Sub
+
+    Private Sub btnEconomicsProfitCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEconomicsProfitCalc.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\ProfitElasticity.csv")
+    End Sub
+
 End Class

@@ -175,6 +175,30 @@ Public Class FormTests
     <InlineData("btnSwapEquilibrium", "SwapEquilibrium.csv")>
     <InlineData("btnOptionsBinomialPricingCRR", "BinomialCRR.csv")>
     <InlineData("btnBinomialPricingRiskNeutral", "BinomialRiskNeutral.csv")>
+    <InlineData("btnSpotMaketCalc", "SpotMarket.csv")>
+    <InlineData("btnSpotMaketCalcHelp", "SpotMarket.htm")>
+    <InlineData("btnFisherEffect", "FisherEffect.csv")>
+    <InlineData("BtnFisherEffectHelp", "FisherEffect.htm")>
+    <InlineData("btnCurrencyRateCalcMSN", "InterestRateParity.csv")>
+    <InlineData("btnOptionsTransactions", "OptionsTransactions.csv")>
+    <InlineData("btnCommodityMarginHelp", "CommodityMargin.htm")>
+    <InlineData("btnGarmanKohlhagencalc", "GarmanKohlhagen.csv")>
+    <InlineData("btnGarmanKohlhagenCalcHelp", "GarmanKohlhagen.htm")>
+    <InlineData("btnForwardForwardFRA", "ForwardRateAgreement.csv")>
+    <InlineData("btnForwarForward", "ForwardRateAgreement.htm")>
+    <InlineData("btnEconomicsFormula", "EconomicsFormulas.htm")>
+    <InlineData("btnEconomicsTotalCost", "TotalCost.csv")>
+    <InlineData("btnPriceElasticity", "PriceElasticity.csv")>
+    <InlineData("btnPriceElasticityHelp", "PriceElasticity.htm")>
+    <InlineData("btnEconomicsSpreadsheetACMC", "CostIncomeStatement.csv")>
+    <InlineData("btnEconomicsQBE", "BreakEvenOperatingLeverage.csv")>
+    <InlineData("btnEconomicsQbeDolHelp", "BreakEvenOperatingLeverage.htm")>
+    <InlineData("btnEconomicsBECalc", "BreakEvenCalculator.csv")>
+    <InlineData("btnEconomicsEOLCalc", "OperatingLeverage.csv")>
+    <InlineData("btnEconomicsMonopolyPricing", "PricingPower.csv")>
+    <InlineData("brnPriceDescrimination", "PriceDiscrimination.csv")>
+    <InlineData("btnEconomicsLerner", "LernerIndex.csv")>
+    <InlineData("btnEconomicsProfitCalc", "ProfitElasticity.csv")>
     Public Sub ButtonOpensItsShippedDocument(button As String, document As String)
         Assert.Equal("C:\Elvetia\" & document, Opens(button))
         Assert.True(IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "Elvetia", document)), document)
