@@ -989,4 +989,52 @@ Partial Public Class MBACalc
         System.Diagnostics.Process.Start("C:\Elvetia\ProfitElasticity.csv")
     End Sub
 
+    Private Sub btnProjectionsValuation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProjectionsValuation.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\Projections.csv")
+    End Sub
+
+    Private Sub btnOpsMgmtDecTree_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpsMgmtDecTree.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\DecisionTree.csv")
+    End Sub
+
+    Private Sub btnIrrValuation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIrrValuation.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\InternalRateOfReturn.csv")
+    End Sub
+
+    Private Sub btnNPVValuation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNPVValuation.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\NpvPerpetuity.csv")
+    End Sub
+
+    Private Sub btnWACCConstantValuation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWACCConstantValuation.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\WaccConstantDebt.csv")
+    End Sub
+
+    Private Sub btnIdenticalTwinsValuation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIdenticalTwinsValuation.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\AssetBeta.csv")
+    End Sub
+
+    Private Sub btnWACCChangeRatio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWACCChangeRatio.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\WaccChangingDebtRatios.csv")
+    End Sub
+
+    Private Sub btnWACCChangeValue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWACCChangeValue.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\WaccChangingDebtValues.csv")
+    End Sub
+
+    Private Sub btnApvRatioPerpetualDebt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApvRatioPerpetualDebt.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\ApvPerpetualDebtRatios.csv")
+    End Sub
+
+    Private Sub btnApvRatioDebtPaid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApvRatioDebtPaid.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\ApvDebtPaidOffRatios.csv")
+    End Sub
+
+    Private Sub btnApvValuePerpetualDebt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApvValuePerpetualDebt.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\ApvPerpetualDebtValues.csv")
+    End Sub
+
+    Private Sub btnApvValueDebtPaidOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApvValueDebtPaidOff.Click
+        System.Diagnostics.Process.Start("C:\Elvetia\ApvDebtPaidOffValues.csv")
+    End Sub
+
 End Class

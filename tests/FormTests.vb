@@ -199,6 +199,18 @@ Public Class FormTests
     <InlineData("brnPriceDescrimination", "PriceDiscrimination.csv")>
     <InlineData("btnEconomicsLerner", "LernerIndex.csv")>
     <InlineData("btnEconomicsProfitCalc", "ProfitElasticity.csv")>
+    <InlineData("btnProjectionsValuation", "Projections.csv")>
+    <InlineData("btnOpsMgmtDecTree", "DecisionTree.csv")>
+    <InlineData("btnIrrValuation", "InternalRateOfReturn.csv")>
+    <InlineData("btnNPVValuation", "NpvPerpetuity.csv")>
+    <InlineData("btnWACCConstantValuation", "WaccConstantDebt.csv")>
+    <InlineData("btnIdenticalTwinsValuation", "AssetBeta.csv")>
+    <InlineData("btnWACCChangeRatio", "WaccChangingDebtRatios.csv")>
+    <InlineData("btnWACCChangeValue", "WaccChangingDebtValues.csv")>
+    <InlineData("btnApvRatioPerpetualDebt", "ApvPerpetualDebtRatios.csv")>
+    <InlineData("btnApvRatioDebtPaid", "ApvDebtPaidOffRatios.csv")>
+    <InlineData("btnApvValuePerpetualDebt", "ApvPerpetualDebtValues.csv")>
+    <InlineData("btnApvValueDebtPaidOff", "ApvDebtPaidOffValues.csv")>
     Public Sub ButtonOpensItsShippedDocument(button As String, document As String)
         Assert.Equal("C:\Elvetia\" & document, Opens(button))
         Assert.True(IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "Elvetia", document)), document)
