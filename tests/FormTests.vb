@@ -85,6 +85,16 @@ Public Class FormTests
 
     <Theory>
     <InlineData("btnSellingPrice", "lblSellingPrice", "$100.00", "txtCost", "60", "txtGrossMargin", "0.4")>
+    <InlineData("btnGrossMargin", "lblGm", "40.00 %", "txtSpgm", "100", "txtCogm", "60")>
+    <InlineData("btnMarkup", "lblSpmu", "66.67 %", "txtSpmu", "100", "txtComu", "60")>
+    <InlineData("btnSellingPrice4", "lblSP4", "$90.00", "txtCost4", "60", "txtMarkup4", "0.5")>
+    <InlineData("btnVolumeBreakEven5", "lblVolume", "200.00", "txtFixedCost5", "1000", "txtUnitSellingPrice5", "15", "txtVariableCost5", "10")>
+    <InlineData("btnUnitCosts6", "lblUnitCost6", "$9.00", "txtVariableCosts6", "4", "txtUnits6", "200", "txtFixedCosts6", "1000")>
+    <InlineData("btnCurrentRatio", "lblCurrentRatio1", "2.00 ", "txtCurrentAssets1", "300", "txtCurrentLiabilities", "150")>
+    <InlineData("btnQuickRatio2", "lblQuickRatio2", "1.50 ", "txtLiquidAssets2", "150", "txtCurLiab2", "100")>
+    <InlineData("btnCFO3", "lblCfo3", "0.75 ", "txtCashFlowOperations3", "90", "txtAveCurrentLiabilities3", "120")>
+    <InlineData("btnDebt4", "lblDebtEquityRatio", "2.00 ", "txtTotalLiabilities4", "500", "txtEQ4", "250")>
+    <InlineData("btnCFO5", "lblCFO5", "0.50 ", "txtCashOperations5", "300", "txtTotalLiabilities5", "600")>
     <InlineData("btntxtNWC1", "lblNWC1", "$100.00", "txtInventory1", "100", "txtAcctsRec1", "50", "txtOAssets1", "25", "txtAcctsPayable1", "40", "txtOCLiabilities1", "35")>
     <InlineData("btnFreeCashFlow", "lblFreeCashFLow2", "$110.00", "txtEBIT22", "200", "txtTaXRate3", "0.3", "txtDepreciation2", "30", "txtNonCash2", "10", "txtCapEx2", "50", "txtChangCashFlow2", "20")>
     <InlineData("btnOperatingCashFlow3", "lblOperatingCashFlow3", "$195.00", "txtTax3", "0.3", "txtRevenue3", "1000", "txtExpense3", "600", "txtInvestments3", "100", "txtDepreciation3", "50")>
