@@ -257,7 +257,7 @@ Partial Public Class MBACalc
 
     Private Sub btnCFOExpenditures_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCFOExpenditures.Click
         ' Process.Start hands the path to the Windows shell, which opens it with the default
-        ' program for .htm files. Every help button below opens this same page, and Process.Start
+        ' program for .htm files. The Calculate buttons below open this same page, and Process.Start
         ' throws if the file is absent.
         System.Diagnostics.Process.Start("C:\Elvetia\ad.htm")
     End Sub
