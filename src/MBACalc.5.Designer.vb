@@ -598,7 +598,7 @@ Partial Class MBACalc
         Me.TextBox10.Size = New System.Drawing.Size(66, 13)
         Me.TextBox10.TabIndex = 1125
         Me.TextBox10.TabStop = False
-        Me.TextBox10.Text = "i"
+        Me.TextBox10.Text = "Cost"
         '
         'txtSpmu
         '

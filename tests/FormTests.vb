@@ -126,6 +126,13 @@ Public Class FormTests
         Assert.Equal("$100.00", Shows("lblSellingPrice"))
     End Sub
 
+    ''' <summary>The markup calculation reads its second field as the cost, so the label beside it
+    ''' must say so.</summary>
+    <Fact>
+    Public Sub MarkupNamesItsCostField()
+        Assert.Equal("Cost", Shows("TextBox10"))
+    End Sub
+
     <Theory>
     <InlineData("btnCFOExpenditures", "ad.htm")>
     <InlineData("btnIntCoverage1", "ad.htm")>
