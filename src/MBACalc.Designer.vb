@@ -7,7 +7,7 @@ Partial Class MBACalc
 
     Friend WithEvents Finance1 As System.Windows.Forms.TabPage
     Friend WithEvents Finance2 As System.Windows.Forms.TabPage
-    Friend WithEvents lblRealDiscountRate2 As System.Windows.Forms.TabPage
+    Friend WithEvents Finance3 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
     Friend WithEvents Bonds As System.Windows.Forms.TabPage
     Friend WithEvents Profitability As System.Windows.Forms.TabPage
@@ -151,14 +151,14 @@ Partial Class MBACalc
     Friend WithEvents texbox2s As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents btnGarmanKohlhagen As System.Windows.Forms.TabControl
+    Friend WithEvents tabCalculators As System.Windows.Forms.TabControl
     Friend WithEvents lblDaysAccountsPayableOutstanding6 As System.Windows.Forms.Label
     Friend WithEvents lblInventoryHeldRatio5 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents lblDaysOutstanding As System.Windows.Forms.Label
     Friend WithEvents lblInTurn2 As System.Windows.Forms.Label
     Friend WithEvents lblAveAP3 As System.Windows.Forms.Label
-    Friend WithEvents lbltxtAccRevTurn1 As System.Windows.Forms.Label
+    Friend WithEvents lblAccRevTurn1 As System.Windows.Forms.Label
     Friend WithEvents TextBox97 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox96 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox95 As System.Windows.Forms.TextBox
@@ -166,7 +166,7 @@ Partial Class MBACalc
     Friend WithEvents TextBox93 As System.Windows.Forms.TextBox
     Friend WithEvents txtAccRevTurn1 As System.Windows.Forms.TextBox
     Friend WithEvents btnInventoryTurnover2 As System.Windows.Forms.Button
-    Friend WithEvents btnlblAveAP3 As System.Windows.Forms.Button
+    Friend WithEvents btnAveAP3 As System.Windows.Forms.Button
     Friend WithEvents btnDaysOutstanding As System.Windows.Forms.Button
     Friend WithEvents btnInventoryHeldRatio5 As System.Windows.Forms.Button
     Friend WithEvents btnDaysAccountsPayableOutstanding6 As System.Windows.Forms.Button
@@ -276,7 +276,7 @@ Partial Class MBACalc
     Friend WithEvents TextBox123 As System.Windows.Forms.TextBox
     Friend WithEvents lblPerpetuity3 As System.Windows.Forms.Label
     Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
-    Friend WithEvents btnlblPerpetuity3 As System.Windows.Forms.Button
+    Friend WithEvents btnPerpetuity3 As System.Windows.Forms.Button
     Friend WithEvents TextBox128 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
     Friend WithEvents btnPVAnnuity5 As System.Windows.Forms.Button
@@ -345,7 +345,7 @@ Partial Class MBACalc
     Friend WithEvents TextBox172 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox171 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox177 As System.Windows.Forms.TextBox
-    Friend WithEvents btntxtNWC1 As System.Windows.Forms.Button
+    Friend WithEvents btnNWC1 As System.Windows.Forms.Button
     Friend WithEvents btnFreeCashFlow As System.Windows.Forms.Button
     Friend WithEvents txtCapEx2 As System.Windows.Forms.TextBox
     Friend WithEvents txtNonCash2 As System.Windows.Forms.TextBox
@@ -380,7 +380,7 @@ Partial Class MBACalc
     Friend WithEvents txtYearTerminated3 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox207 As System.Windows.Forms.TextBox
     Friend WithEvents btnRateOFReturn4 As System.Windows.Forms.Button
-    Friend WithEvents txtDivident4 As System.Windows.Forms.Button
+    Friend WithEvents btnRealDiscountRate2 As System.Windows.Forms.Button
     Friend WithEvents btnTerminalValue3 As System.Windows.Forms.Button
     Friend WithEvents TextBox200 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox199 As System.Windows.Forms.TextBox

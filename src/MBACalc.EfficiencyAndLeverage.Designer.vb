@@ -332,16 +332,16 @@ Partial Public Class MBACalc
         Me.lblAveAP3.TabIndex = 1131
         Me.lblAveAP3.Text = ".............."
         '
-        'lbltxtAccRevTurn1
+        'lblAccRevTurn1
         '
-        Me.lbltxtAccRevTurn1.AutoSize = True
-        Me.lbltxtAccRevTurn1.BackColor = System.Drawing.Color.White
-        Me.lbltxtAccRevTurn1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lbltxtAccRevTurn1.Location = New System.Drawing.Point(598, 74)
-        Me.lbltxtAccRevTurn1.Name = "lbltxtAccRevTurn1"
-        Me.lbltxtAccRevTurn1.Size = New System.Drawing.Size(51, 15)
-        Me.lbltxtAccRevTurn1.TabIndex = 1130
-        Me.lbltxtAccRevTurn1.Text = ".............."
+        Me.lblAccRevTurn1.AutoSize = True
+        Me.lblAccRevTurn1.BackColor = System.Drawing.Color.White
+        Me.lblAccRevTurn1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblAccRevTurn1.Location = New System.Drawing.Point(598, 74)
+        Me.lblAccRevTurn1.Name = "lblAccRevTurn1"
+        Me.lblAccRevTurn1.Size = New System.Drawing.Size(51, 15)
+        Me.lblAccRevTurn1.TabIndex = 1130
+        Me.lblAccRevTurn1.Text = ".............."
         '
         'TextBox63
         '

@@ -202,15 +202,15 @@ Partial Class MBACalc
         Me.TextBox129.TabStop = False
         Me.TextBox129.Text = "Perpetuity"
         '
-        'btnlblPerpetuity3
+        'btnPerpetuity3
         '
-        Me.btnlblPerpetuity3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.btnlblPerpetuity3.Location = New System.Drawing.Point(423, 130)
-        Me.btnlblPerpetuity3.Name = "btnlblPerpetuity3"
-        Me.btnlblPerpetuity3.Size = New System.Drawing.Size(75, 23)
-        Me.btnlblPerpetuity3.TabIndex = 11
-        Me.btnlblPerpetuity3.Text = "Calculate"
-        Me.btnlblPerpetuity3.UseVisualStyleBackColor = False
+        Me.btnPerpetuity3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.btnPerpetuity3.Location = New System.Drawing.Point(423, 130)
+        Me.btnPerpetuity3.Name = "btnPerpetuity3"
+        Me.btnPerpetuity3.Size = New System.Drawing.Size(75, 23)
+        Me.btnPerpetuity3.TabIndex = 11
+        Me.btnPerpetuity3.Text = "Calculate"
+        Me.btnPerpetuity3.UseVisualStyleBackColor = False
         '
         'TextBox128
         '
@@ -542,7 +542,7 @@ Partial Class MBACalc
         Me.Finance2.Controls.Add(Me.txtTaXRate3)
         Me.Finance2.Controls.Add(Me.txtEBIT22)
         Me.Finance2.Controls.Add(Me.TextBox177)
-        Me.Finance2.Controls.Add(Me.btntxtNWC1)
+        Me.Finance2.Controls.Add(Me.btnNWC1)
         Me.Finance2.Controls.Add(Me.txtAcctsRec1)
         Me.Finance2.Controls.Add(Me.txtOAssets1)
         Me.Finance2.Controls.Add(Me.txtAcctsPayable1)
@@ -984,15 +984,15 @@ Partial Class MBACalc
         Me.TextBox177.TabStop = False
         Me.TextBox177.Text = " Capital"
         '
-        'btntxtNWC1
+        'btnNWC1
         '
-        Me.btntxtNWC1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.btntxtNWC1.Location = New System.Drawing.Point(397, 89)
-        Me.btntxtNWC1.Name = "btntxtNWC1"
-        Me.btntxtNWC1.Size = New System.Drawing.Size(75, 23)
-        Me.btntxtNWC1.TabIndex = 6
-        Me.btntxtNWC1.Text = "Calculate"
-        Me.btntxtNWC1.UseVisualStyleBackColor = False
+        Me.btnNWC1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.btnNWC1.Location = New System.Drawing.Point(397, 89)
+        Me.btnNWC1.Name = "btnNWC1"
+        Me.btnNWC1.Size = New System.Drawing.Size(75, 23)
+        Me.btnNWC1.TabIndex = 6
+        Me.btnNWC1.Text = "Calculate"
+        Me.btnNWC1.UseVisualStyleBackColor = False
         '
         'txtAcctsRec1
         '

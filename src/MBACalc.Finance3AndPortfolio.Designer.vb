@@ -58,62 +58,62 @@ Partial Class MBACalc
         Me.TextBox122.TabStop = False
         Me.TextBox122.Text = "Free Cash Flow = (EBIT *(1- Tax Rate) + Depreciation & Non Cash Charges "
         '
-        'lblRealDiscountRate2
+        'Finance3
         '
-        Me.lblRealDiscountRate2.BackColor = System.Drawing.Color.PowderBlue
-        Me.lblRealDiscountRate2.Controls.Add(Me.brnDividendCoverHelp)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox325)
-        Me.lblRealDiscountRate2.Controls.Add(Me.btnDividendCover)
-        Me.lblRealDiscountRate2.Controls.Add(Me.lblDividendCover)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox331)
-        Me.lblRealDiscountRate2.Controls.Add(Me.btnDividenPayoutRatio)
-        Me.lblRealDiscountRate2.Controls.Add(Me.lblPayoutRatio)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtAnnualDividend)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtEarningsPerShare)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtDividendCoverDPS)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtDividendCoverEPS)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox326)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox324)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox323)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox322)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox321)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox320)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox191)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox237)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox236)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox231)
-        Me.lblRealDiscountRate2.Controls.Add(Me.lblRateOFReturn4)
-        Me.lblRealDiscountRate2.Controls.Add(Me.Label6)
-        Me.lblRealDiscountRate2.Controls.Add(Me.Help)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox150)
-        Me.lblRealDiscountRate2.Controls.Add(Me.lblTerminalValue3)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox193)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox192)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtRnominalDiscount2)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox215)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox214)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox213)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtBMarket4)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtDiv4)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtYearTerminated3)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox207)
-        Me.lblRealDiscountRate2.Controls.Add(Me.btnRateOFReturn4)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtDivident4)
-        Me.lblRealDiscountRate2.Controls.Add(Me.btnTerminalValue3)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox200)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox199)
-        Me.lblRealDiscountRate2.Controls.Add(Me.TextBox198)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtRnominal2)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtRinflation2)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtTV3)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtDiscountRate3)
-        Me.lblRealDiscountRate2.Controls.Add(Me.txtCMarket4)
-        Me.lblRealDiscountRate2.Location = New System.Drawing.Point(4, 22)
-        Me.lblRealDiscountRate2.Name = "lblRealDiscountRate2"
-        Me.lblRealDiscountRate2.Padding = New System.Windows.Forms.Padding(3)
-        Me.lblRealDiscountRate2.Size = New System.Drawing.Size(723, 567)
-        Me.lblRealDiscountRate2.TabIndex = 5
-        Me.lblRealDiscountRate2.Text = "Finance 3"
+        Me.Finance3.BackColor = System.Drawing.Color.PowderBlue
+        Me.Finance3.Controls.Add(Me.brnDividendCoverHelp)
+        Me.Finance3.Controls.Add(Me.TextBox325)
+        Me.Finance3.Controls.Add(Me.btnDividendCover)
+        Me.Finance3.Controls.Add(Me.lblDividendCover)
+        Me.Finance3.Controls.Add(Me.TextBox331)
+        Me.Finance3.Controls.Add(Me.btnDividenPayoutRatio)
+        Me.Finance3.Controls.Add(Me.lblPayoutRatio)
+        Me.Finance3.Controls.Add(Me.txtAnnualDividend)
+        Me.Finance3.Controls.Add(Me.txtEarningsPerShare)
+        Me.Finance3.Controls.Add(Me.txtDividendCoverDPS)
+        Me.Finance3.Controls.Add(Me.txtDividendCoverEPS)
+        Me.Finance3.Controls.Add(Me.TextBox326)
+        Me.Finance3.Controls.Add(Me.TextBox324)
+        Me.Finance3.Controls.Add(Me.TextBox323)
+        Me.Finance3.Controls.Add(Me.TextBox322)
+        Me.Finance3.Controls.Add(Me.TextBox321)
+        Me.Finance3.Controls.Add(Me.TextBox320)
+        Me.Finance3.Controls.Add(Me.TextBox191)
+        Me.Finance3.Controls.Add(Me.TextBox237)
+        Me.Finance3.Controls.Add(Me.TextBox236)
+        Me.Finance3.Controls.Add(Me.TextBox231)
+        Me.Finance3.Controls.Add(Me.lblRateOFReturn4)
+        Me.Finance3.Controls.Add(Me.Label6)
+        Me.Finance3.Controls.Add(Me.Help)
+        Me.Finance3.Controls.Add(Me.TextBox150)
+        Me.Finance3.Controls.Add(Me.lblTerminalValue3)
+        Me.Finance3.Controls.Add(Me.TextBox193)
+        Me.Finance3.Controls.Add(Me.TextBox192)
+        Me.Finance3.Controls.Add(Me.txtRnominalDiscount2)
+        Me.Finance3.Controls.Add(Me.TextBox215)
+        Me.Finance3.Controls.Add(Me.TextBox214)
+        Me.Finance3.Controls.Add(Me.TextBox213)
+        Me.Finance3.Controls.Add(Me.txtBMarket4)
+        Me.Finance3.Controls.Add(Me.txtDiv4)
+        Me.Finance3.Controls.Add(Me.txtYearTerminated3)
+        Me.Finance3.Controls.Add(Me.TextBox207)
+        Me.Finance3.Controls.Add(Me.btnRateOFReturn4)
+        Me.Finance3.Controls.Add(Me.btnRealDiscountRate2)
+        Me.Finance3.Controls.Add(Me.btnTerminalValue3)
+        Me.Finance3.Controls.Add(Me.TextBox200)
+        Me.Finance3.Controls.Add(Me.TextBox199)
+        Me.Finance3.Controls.Add(Me.TextBox198)
+        Me.Finance3.Controls.Add(Me.txtRnominal2)
+        Me.Finance3.Controls.Add(Me.txtRinflation2)
+        Me.Finance3.Controls.Add(Me.txtTV3)
+        Me.Finance3.Controls.Add(Me.txtDiscountRate3)
+        Me.Finance3.Controls.Add(Me.txtCMarket4)
+        Me.Finance3.Location = New System.Drawing.Point(4, 22)
+        Me.Finance3.Name = "Finance3"
+        Me.Finance3.Padding = New System.Windows.Forms.Padding(3)
+        Me.Finance3.Size = New System.Drawing.Size(723, 567)
+        Me.Finance3.TabIndex = 5
+        Me.Finance3.Text = "Finance 3"
         '
         'brnDividendCoverHelp
         '
@@ -494,15 +494,15 @@ Partial Class MBACalc
         Me.btnRateOFReturn4.Text = "Calculate"
         Me.btnRateOFReturn4.UseVisualStyleBackColor = False
         '
-        'txtDivident4
+        'btnRealDiscountRate2
         '
-        Me.txtDivident4.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.txtDivident4.Location = New System.Drawing.Point(375, 208)
-        Me.txtDivident4.Name = "txtDivident4"
-        Me.txtDivident4.Size = New System.Drawing.Size(75, 23)
-        Me.txtDivident4.TabIndex = 7
-        Me.txtDivident4.Text = "Calculate"
-        Me.txtDivident4.UseVisualStyleBackColor = False
+        Me.btnRealDiscountRate2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.btnRealDiscountRate2.Location = New System.Drawing.Point(375, 208)
+        Me.btnRealDiscountRate2.Name = "btnRealDiscountRate2"
+        Me.btnRealDiscountRate2.Size = New System.Drawing.Size(75, 23)
+        Me.btnRealDiscountRate2.TabIndex = 7
+        Me.btnRealDiscountRate2.Text = "Calculate"
+        Me.btnRealDiscountRate2.UseVisualStyleBackColor = False
         '
         'btnTerminalValue3
         '

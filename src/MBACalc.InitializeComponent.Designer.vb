@@ -50,7 +50,7 @@ Partial Public Class MBACalc
         Me.TextBox115 = New System.Windows.Forms.TextBox
         Me.lblPerpetuity3 = New System.Windows.Forms.Label
         Me.TextBox129 = New System.Windows.Forms.TextBox
-        Me.btnlblPerpetuity3 = New System.Windows.Forms.Button
+        Me.btnPerpetuity3 = New System.Windows.Forms.Button
         Me.TextBox128 = New System.Windows.Forms.TextBox
         Me.TextBox127 = New System.Windows.Forms.TextBox
         Me.TextBox126 = New System.Windows.Forms.TextBox
@@ -125,7 +125,7 @@ Partial Public Class MBACalc
         Me.txtTaXRate3 = New System.Windows.Forms.TextBox
         Me.txtEBIT22 = New System.Windows.Forms.TextBox
         Me.TextBox177 = New System.Windows.Forms.TextBox
-        Me.btntxtNWC1 = New System.Windows.Forms.Button
+        Me.btnNWC1 = New System.Windows.Forms.Button
         Me.txtAcctsRec1 = New System.Windows.Forms.TextBox
         Me.txtOAssets1 = New System.Windows.Forms.TextBox
         Me.txtAcctsPayable1 = New System.Windows.Forms.TextBox
@@ -148,7 +148,7 @@ Partial Public Class MBACalc
         Me.TextBox143 = New System.Windows.Forms.TextBox
         Me.TextBox139 = New System.Windows.Forms.TextBox
         Me.TextBox122 = New System.Windows.Forms.TextBox
-        Me.lblRealDiscountRate2 = New System.Windows.Forms.TabPage
+        Me.Finance3 = New System.Windows.Forms.TabPage
         Me.brnDividendCoverHelp = New System.Windows.Forms.Button
         Me.TextBox325 = New System.Windows.Forms.TextBox
         Me.btnDividendCover = New System.Windows.Forms.Button
@@ -186,7 +186,7 @@ Partial Public Class MBACalc
         Me.txtYearTerminated3 = New System.Windows.Forms.TextBox
         Me.TextBox207 = New System.Windows.Forms.TextBox
         Me.btnRateOFReturn4 = New System.Windows.Forms.Button
-        Me.txtDivident4 = New System.Windows.Forms.Button
+        Me.btnRealDiscountRate2 = New System.Windows.Forms.Button
         Me.btnTerminalValue3 = New System.Windows.Forms.Button
         Me.TextBox200 = New System.Windows.Forms.TextBox
         Me.TextBox199 = New System.Windows.Forms.TextBox
@@ -332,7 +332,7 @@ Partial Public Class MBACalc
         Me.TextBox93 = New System.Windows.Forms.TextBox
         Me.txtAccRevTurn1 = New System.Windows.Forms.TextBox
         Me.btnInventoryTurnover2 = New System.Windows.Forms.Button
-        Me.btnlblAveAP3 = New System.Windows.Forms.Button
+        Me.btnAveAP3 = New System.Windows.Forms.Button
         Me.btnDaysOutstanding = New System.Windows.Forms.Button
         Me.btnInventoryHeldRatio5 = New System.Windows.Forms.Button
         Me.btnDaysAccountsPayableOutstanding6 = New System.Windows.Forms.Button
@@ -370,7 +370,7 @@ Partial Public Class MBACalc
         Me.lblDaysOutstanding = New System.Windows.Forms.Label
         Me.lblInTurn2 = New System.Windows.Forms.Label
         Me.lblAveAP3 = New System.Windows.Forms.Label
-        Me.lbltxtAccRevTurn1 = New System.Windows.Forms.Label
+        Me.lblAccRevTurn1 = New System.Windows.Forms.Label
         Me.TextBox63 = New System.Windows.Forms.TextBox
         Me.txtAcctRec1 = New System.Windows.Forms.TextBox
         Me.btnAccountsReceivableTurnover1 = New System.Windows.Forms.Button
@@ -517,7 +517,7 @@ Partial Public Class MBACalc
         Me.texbox2s = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.TextBox1 = New System.Windows.Forms.TextBox
-        Me.btnGarmanKohlhagen = New System.Windows.Forms.TabControl
+        Me.tabCalculators = New System.Windows.Forms.TabControl
         Me.Options = New System.Windows.Forms.TabPage
         Me.TextBox318 = New System.Windows.Forms.TextBox
         Me.TextBox317 = New System.Windows.Forms.TextBox
@@ -702,7 +702,7 @@ Partial Public Class MBACalc
         Me.TextBox278 = New System.Windows.Forms.TextBox
         Me.Finance1.SuspendLayout()
         Me.Finance2.SuspendLayout()
-        Me.lblRealDiscountRate2.SuspendLayout()
+        Me.Finance3.SuspendLayout()
         Me.TabPage8.SuspendLayout()
         Me.Bonds.SuspendLayout()
         Me.Profitability.SuspendLayout()
@@ -710,7 +710,7 @@ Partial Public Class MBACalc
         Me.Leverage2.SuspendLayout()
         Me.Leverage1.SuspendLayout()
         Me.TabMarketing.SuspendLayout()
-        Me.btnGarmanKohlhagen.SuspendLayout()
+        Me.tabCalculators.SuspendLayout()
         Me.Options.SuspendLayout()
         Me.TabPage1.SuspendLayout()
         Me.TabPage2.SuspendLayout()
@@ -765,7 +765,7 @@ Partial Public Class MBACalc
         Me.Finance1.Controls.Add(Me.TextBox115)
         Me.Finance1.Controls.Add(Me.lblPerpetuity3)
         Me.Finance1.Controls.Add(Me.TextBox129)
-        Me.Finance1.Controls.Add(Me.btnlblPerpetuity3)
+        Me.Finance1.Controls.Add(Me.btnPerpetuity3)
         Me.Finance1.Controls.Add(Me.TextBox128)
         Me.Finance1.Controls.Add(Me.TextBox127)
         Me.Finance1.Controls.Add(Me.TextBox126)

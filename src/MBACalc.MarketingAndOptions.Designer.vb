@@ -826,28 +826,28 @@ Partial Class MBACalc
         Me.TextBox1.TabStop = False
         Me.TextBox1.Text = "Selling Price = Total Cost ÷ (1 - Gross Margin)"
         '
-        'btnGarmanKohlhagen
+        'tabCalculators
         '
-        Me.btnGarmanKohlhagen.Controls.Add(Me.TabMarketing)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.Leverage1)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.Leverage2)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.Efficiency)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.Profitability)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.Finance1)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.Finance2)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.lblRealDiscountRate2)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.TabPage8)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.Bonds)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.Options)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.TabPage1)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.TabPage2)
-        Me.btnGarmanKohlhagen.Controls.Add(Me.TabPage3)
-        Me.btnGarmanKohlhagen.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnGarmanKohlhagen.Location = New System.Drawing.Point(0, 27)
-        Me.btnGarmanKohlhagen.Name = "btnGarmanKohlhagen"
-        Me.btnGarmanKohlhagen.SelectedIndex = 0
-        Me.btnGarmanKohlhagen.Size = New System.Drawing.Size(731, 593)
-        Me.btnGarmanKohlhagen.TabIndex = 1
+        Me.tabCalculators.Controls.Add(Me.TabMarketing)
+        Me.tabCalculators.Controls.Add(Me.Leverage1)
+        Me.tabCalculators.Controls.Add(Me.Leverage2)
+        Me.tabCalculators.Controls.Add(Me.Efficiency)
+        Me.tabCalculators.Controls.Add(Me.Profitability)
+        Me.tabCalculators.Controls.Add(Me.Finance1)
+        Me.tabCalculators.Controls.Add(Me.Finance2)
+        Me.tabCalculators.Controls.Add(Me.Finance3)
+        Me.tabCalculators.Controls.Add(Me.TabPage8)
+        Me.tabCalculators.Controls.Add(Me.Bonds)
+        Me.tabCalculators.Controls.Add(Me.Options)
+        Me.tabCalculators.Controls.Add(Me.TabPage1)
+        Me.tabCalculators.Controls.Add(Me.TabPage2)
+        Me.tabCalculators.Controls.Add(Me.TabPage3)
+        Me.tabCalculators.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tabCalculators.Location = New System.Drawing.Point(0, 27)
+        Me.tabCalculators.Name = "tabCalculators"
+        Me.tabCalculators.SelectedIndex = 0
+        Me.tabCalculators.Size = New System.Drawing.Size(731, 593)
+        Me.tabCalculators.TabIndex = 1
         '
         'Options
         '

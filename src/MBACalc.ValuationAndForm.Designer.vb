@@ -786,7 +786,7 @@ Partial Class MBACalc
         Me.AutoSize = True
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(804, 585)
-        Me.Controls.Add(Me.btnGarmanKohlhagen)
+        Me.Controls.Add(Me.tabCalculators)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "MBACalc"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -795,8 +795,8 @@ Partial Class MBACalc
         Me.Finance1.PerformLayout()
         Me.Finance2.ResumeLayout(False)
         Me.Finance2.PerformLayout()
-        Me.lblRealDiscountRate2.ResumeLayout(False)
-        Me.lblRealDiscountRate2.PerformLayout()
+        Me.Finance3.ResumeLayout(False)
+        Me.Finance3.PerformLayout()
         Me.TabPage8.ResumeLayout(False)
         Me.TabPage8.PerformLayout()
         Me.Bonds.ResumeLayout(False)
@@ -811,7 +811,7 @@ Partial Class MBACalc
         Me.Leverage1.PerformLayout()
         Me.TabMarketing.ResumeLayout(False)
         Me.TabMarketing.PerformLayout()
-        Me.btnGarmanKohlhagen.ResumeLayout(False)
+        Me.tabCalculators.ResumeLayout(False)
         Me.Options.ResumeLayout(False)
         Me.Options.PerformLayout()
         Me.TabPage1.ResumeLayout(False)

@@ -5,7 +5,7 @@ Partial Public Class MBACalc
     ''' Works out the selling price from cost and a target gross margin, which is entered as a
     ''' fraction, not a percentage. Cost 60 with margin 0.4 gives 60 / (1 - 0.4) = 100.
     ''' </summary>
-    Private Sub Calculate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSellingPrice.Click
+    Private Sub btnSellingPrice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSellingPrice.Click
         ' Emptiness is tested before IsNumeric because IsNumeric also rejects empty text. In this
         ' order a blank field gets the "Fill in all fields" message rather than "Enter Numbers
         ' only". The same two-step check opens every calculation handler below.
@@ -278,7 +278,7 @@ Partial Public Class MBACalc
         System.Diagnostics.Process.Start("C:\Elvetia\ad.htm")
     End Sub
 
-    Private Sub btnlblAveAP3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlblAveAP3.Click
+    Private Sub btnAveAP3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAveAP3.Click
         System.Diagnostics.Process.Start("C:\Elvetia\ad.htm")
     End Sub
 
@@ -322,7 +322,7 @@ Partial Public Class MBACalc
         System.Diagnostics.Process.Start("C:\Elvetia\ad.htm")
     End Sub
 
-    Private Sub btnlblPerpetuity3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlblPerpetuity3.Click
+    Private Sub btnPerpetuity3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPerpetuity3.Click
         System.Diagnostics.Process.Start("C:\Elvetia\ad.htm")
     End Sub
 
@@ -350,7 +350,7 @@ Partial Public Class MBACalc
     ''' Net working capital = inventory + accounts receivable + other current assets less accounts
     ''' payable and other current liabilities: 100 + 50 + 25 - 40 - 35 gives $100.00.
     ''' </summary>
-    Private Sub btntxtNWC1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btntxtNWC1.Click
+    Private Sub btnNWC1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNWC1.Click
         If txtInventory1.Text = "" Or txtAcctsRec1.Text = "" Or txtOAssets1.Text = "" Or txtAcctsPayable1.Text = "" Or txtOCLiabilities1.Text = "" Then
             MsgBox("Fill in all fields")
             Exit Sub
@@ -501,9 +501,9 @@ Partial Public Class MBACalc
 
     ''' <summary>
     ''' Real discount rate = (1 + nominal rate) / (1 + inflation rate) - 1: 0.1 nominal and 0.0476
-    ''' inflation give about "5.00 %". The button is named txtDivident4 on the form.
+    ''' inflation give about "5.00 %".
     ''' </summary>
-    Private Sub txtDivident4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDivident4.Click
+    Private Sub btnRealDiscountRate2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRealDiscountRate2.Click
         If txtRnominal2.Text = "" Or txtRinflation2.Text = "" Then
             MsgBox("Fill in all fields")
             Exit Sub

@@ -37,7 +37,7 @@ Public Class FormTests
             Find(fields(i)).Text = fields(i + 1)
         Next
         Dim target = CType(Find(button), Button)
-        Dim tabs = CType(Find("btnGarmanKohlhagen"), TabControl)
+        Dim tabs = CType(Find("tabCalculators"), TabControl)
         Dim page As Control = target
         Do Until TypeOf page Is TabPage
             page = page.Parent
@@ -77,7 +77,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub FormStartsWithItsFourteenTabs()
-        Dim tabs = CType(Find("btnGarmanKohlhagen"), TabControl)
+        Dim tabs = CType(Find("tabCalculators"), TabControl)
         Assert.Equal(14, tabs.TabPages.Count)
         Assert.Equal("Marketing", tabs.TabPages(0).Text)
         Assert.NotNull(form.Icon)
@@ -95,13 +95,13 @@ Public Class FormTests
     <InlineData("btnCFO3", "lblCfo3", "0.75 ", "txtCashFlowOperations3", "90", "txtAveCurrentLiabilities3", "120")>
     <InlineData("btnDebt4", "lblDebtEquityRatio", "2.00 ", "txtTotalLiabilities4", "500", "txtEQ4", "250")>
     <InlineData("btnCFO5", "lblCFO5", "0.50 ", "txtCashOperations5", "300", "txtTotalLiabilities5", "600")>
-    <InlineData("btntxtNWC1", "lblNWC1", "$100.00", "txtInventory1", "100", "txtAcctsRec1", "50", "txtOAssets1", "25", "txtAcctsPayable1", "40", "txtOCLiabilities1", "35")>
+    <InlineData("btnNWC1", "lblNWC1", "$100.00", "txtInventory1", "100", "txtAcctsRec1", "50", "txtOAssets1", "25", "txtAcctsPayable1", "40", "txtOCLiabilities1", "35")>
     <InlineData("btnFreeCashFlow", "lblFreeCashFLow2", "$110.00", "txtEBIT22", "200", "txtTaXRate3", "0.3", "txtDepreciation2", "30", "txtNonCash2", "10", "txtCapEx2", "50", "txtChangCashFlow2", "20")>
     <InlineData("btnOperatingCashFlow3", "lblOperatingCashFlow3", "$195.00", "txtTax3", "0.3", "txtRevenue3", "1000", "txtExpense3", "600", "txtInvestments3", "100", "txtDepreciation3", "50")>
     <InlineData("btnDepreciatedAmount5", "lblDepreciatedAmount5", "$250.00", "txtExpAmt5", "1000", "txtYear5", "4")>
     <InlineData("btnTaxShield6", "lblTaxShield6", "$60.00", "txtDepreciation6", "200", "txtTaxRate6", "0.3")>
     <InlineData("btnTerminalValue3", "lblTerminalValue3", "$1,000.00", "txtTV3", "1210", "txtDiscountRate3", "0.1", "txtYearTerminated3", "3")>
-    <InlineData("txtDivident4", "Label6", "5.00 %", "txtRnominal2", "0.1", "txtRinflation2", "0.0476")>
+    <InlineData("btnRealDiscountRate2", "Label6", "5.00 %", "txtRnominal2", "0.1", "txtRinflation2", "0.0476")>
     <InlineData("btnDividenPayoutRatio", "lblPayoutRatio", "40.00 %", "txtAnnualDividend", "2", "txtEarningsPerShare", "5")>
     <InlineData("btnDividendCover", "lblDividendCover", "2.50 ", "txtDividendCoverEPS", "5", "txtDividendCoverDPS", "2")>
     <InlineData("btnRateOFReturn4", "lblRateOFReturn4", "12.00 %", "txtDiv4", "2", "txtCMarket4", "110", "txtBMarket4", "100")>
@@ -139,7 +139,7 @@ Public Class FormTests
     <InlineData("btnBurden", "ad.htm")>
     <InlineData("btnAccountsReceivableTurnover1", "ad.htm")>
     <InlineData("btnInventoryTurnover2", "ad.htm")>
-    <InlineData("btnlblAveAP3", "ad.htm")>
+    <InlineData("btnAveAP3", "ad.htm")>
     <InlineData("btnDaysOutstanding", "ad.htm")>
     <InlineData("btnInventoryHeldRatio5", "ad.htm")>
     <InlineData("btnDaysAccountsPayableOutstanding6", "ad.htm")>
@@ -150,7 +150,7 @@ Public Class FormTests
     <InlineData("btnEarningsPerShare5", "ad.htm")>
     <InlineData("btnPresentValue1", "ad.htm")>
     <InlineData("btnFutureValue2", "ad.htm")>
-    <InlineData("btnlblPerpetuity3", "ad.htm")>
+    <InlineData("btnPerpetuity3", "ad.htm")>
     <InlineData("btnAmount4", "ad.htm")>
     <InlineData("btnPVAnnuity5", "ad.htm")>
     <InlineData("btnAnnuityAmount6", "ad.htm")>
