@@ -25,7 +25,7 @@ Partial Public Class MBACalc
         Dim sellingPrice As Double
         ' A margin of exactly 1 makes the divisor zero. With a positive cost, margins above 1 give
         ' a negative price.
-        sellingPrice = CDbl(CStr(strCost / (1 - strGrossMargin)))
+        sellingPrice = strCost / (1 - strGrossMargin)
         ' The "c" format takes the currency symbol and number of decimals from the current
         ' culture.
         lblSellingPrice.Text = sellingPrice.ToString("c")
@@ -50,7 +50,7 @@ Partial Public Class MBACalc
         strSpgm = CDbl(txtSpgm.Text)
         Dim grossMargin As Double
         ' A selling price of zero makes the divisor zero.
-        grossMargin = CDbl(CStr((strSpgm - strCogm) / strSpgm))
+        grossMargin = (strSpgm - strCogm) / strSpgm
         ' The % in the pattern multiplies by 100, so 0.4 displays as "40.00 %".
         lblGm.Text = Format(grossMargin, "###,#0.00 %")
     End Sub
@@ -74,7 +74,7 @@ Partial Public Class MBACalc
         strComu = CDbl(txtComu.Text)
         Dim Sgm As Double
         ' A cost of zero makes the divisor zero.
-        Sgm = CDbl(CStr((strSpmu - strComu) / strComu))
+        Sgm = (strSpmu - strComu) / strComu
         lblSpmu.Text = Format(Sgm, "###,#0.00 %")
     End Sub
 
@@ -96,7 +96,7 @@ Partial Public Class MBACalc
         strMarkup = CDbl(txtMarkup4.Text)
         strCost = CDbl(txtCost4.Text)
         Dim sP As Double
-        sP = CDbl(CStr(strCost * (1 + strMarkup)))
+        sP = strCost * (1 + strMarkup)
         lblSP4.Text = sP.ToString("c")
     End Sub
 
@@ -122,7 +122,7 @@ Partial Public Class MBACalc
         Dim vBE As Double
         ' A price equal to the variable cost makes the divisor zero. A price below it gives a
         ' negative volume.
-        vBE = CDbl(CStr(strFixedCost / (strUnitSellingPrice - strVariableCost)))
+        vBE = strFixedCost / (strUnitSellingPrice - strVariableCost)
         lblVolume.Text = Format(vBE, "###,#0.00")
     End Sub
 
@@ -147,7 +147,7 @@ Partial Public Class MBACalc
         strFixedCosts = CDbl(txtFixedCosts6.Text)
         Dim uC As Double
         ' A unit count of zero makes the divisor zero.
-        uC = CDbl(strVariableCosts + (strFixedCosts / strUnits))
+        uC = strVariableCosts + (strFixedCosts / strUnits)
         lblUnitCost6.Text = uC.ToString("C")
     End Sub
 
@@ -169,7 +169,7 @@ Partial Public Class MBACalc
         strCurrentLiabilities = CDbl(txtCurrentLiabilities.Text)
         strCurrentAssets = CDbl(txtCurrentAssets1.Text)
         Dim cR As Double
-        cR = CDbl(CStr(strCurrentAssets / strCurrentLiabilities))
+        cR = strCurrentAssets / strCurrentLiabilities
         ' The pattern ends in a space, so the shown text carries a trailing blank.
         lblCurrentRatio1.Text = Format(cR, "###,#0.00 ")
     End Sub
@@ -188,7 +188,7 @@ Partial Public Class MBACalc
         strLiquidAssets = CDbl(txtLiquidAssets2.Text)
         strCurLiab = CDbl(txtCurLiab2.Text)
         Dim qR As Double
-        qR = CDbl(CStr(strLiquidAssets / strCurLiab))
+        qR = strLiquidAssets / strCurLiab
         lblQuickRatio2.Text = Format(qR, "###,#0.00 ")
     End Sub
 
@@ -209,7 +209,7 @@ Partial Public Class MBACalc
         strCs = CDbl(txtCashFlowOperations3.Text)
         strAVG = CDbl(txtAveCurrentLiabilities3.Text)
         Dim flo As Double
-        flo = CDbl(CStr(strCs / strAVG))
+        flo = strCs / strAVG
         lblCfo3.Text = Format(flo, "###,#0.00 ")
     End Sub
 
@@ -230,7 +230,7 @@ Partial Public Class MBACalc
         Dim rD As Double
         strTLS = CDbl(txtTotalLiabilities4.Text)
         strEqu = CDbl(txtEQ4.Text)
-        rD = CDbl(CStr(strTLS / strEqu))
+        rD = strTLS / strEqu
         lblDebtEquityRatio.Text = Format(rD, "###,#0.00 ")
     End Sub
 
@@ -251,7 +251,7 @@ Partial Public Class MBACalc
         Dim sov As Double
         strCO = CDbl(txtCashOperations5.Text)
         strTLC = CDbl(txtTotalLiabilities5.Text)
-        sov = CDbl(CStr(strCO / strTLC))
+        sov = strCO / strTLC
         lblCFO5.Text = Format(sov, "###,#0.00 ")
     End Sub
 
@@ -370,7 +370,7 @@ Partial Public Class MBACalc
         strAcctsPayable = CDbl(txtAcctsPayable1.Text)
         strOCLiabilities = CDbl(txtOCLiabilities1.Text)
         Dim nWC As Double
-        nWC = CDbl(CStr(strInventory + strAcctsRec + strOAssets - strAcctsPayable - strOCLiabilities))
+        nWC = strInventory + strAcctsRec + strOAssets - strAcctsPayable - strOCLiabilities
         lblNWC1.Text = nWC.ToString("c")
     End Sub
 
@@ -400,7 +400,7 @@ Partial Public Class MBACalc
         strCapEx = CDbl(txtCapEx2.Text)
         strChangCashFlow = CDbl(txtChangCashFlow2.Text)
         Dim fCF As Double
-        fCF = CDbl(CStr(strEBIT * (1 - strTaxRate) + strDepreciation + strNonCash - strCapEx - strChangCashFlow))
+        fCF = strEBIT * (1 - strTaxRate) + strDepreciation + strNonCash - strCapEx - strChangCashFlow
         lblFreeCashFLow2.Text = fCF.ToString("c")
     End Sub
 
@@ -428,7 +428,7 @@ Partial Public Class MBACalc
         strInvestments = CDbl(txtInvestments3.Text)
         strDepreciation = CDbl(txtDepreciation3.Text)
         Dim oCF As Double
-        oCF = CDbl(CStr((1 - strTax) * (strRevenue - strExpense) - strInvestments + strTax * strDepreciation))
+        oCF = (1 - strTax) * (strRevenue - strExpense) - strInvestments + strTax * strDepreciation
         lblOperatingCashFlow3.Text = oCF.ToString("c")
     End Sub
 
@@ -450,7 +450,7 @@ Partial Public Class MBACalc
         strYear = CDbl(txtYear5.Text)
         Dim dA As Double
         ' Zero years makes the divisor zero.
-        dA = CDbl(CStr(strExpAmt / strYear))
+        dA = strExpAmt / strYear
         lblDepreciatedAmount5.Text = dA.ToString("c")
     End Sub
 
@@ -471,7 +471,7 @@ Partial Public Class MBACalc
         strDepreciation = CDbl(txtDepreciation6.Text)
         strTaxRate = CDbl(txtTaxRate6.Text)
         Dim tS As Double
-        tS = CDbl(CStr(strDepreciation * strTaxRate))
+        tS = strDepreciation * strTaxRate
         lblTaxShield6.Text = tS.ToString("c")
     End Sub
 
@@ -495,7 +495,7 @@ Partial Public Class MBACalc
         strDiscountRate = CDbl(txtDiscountRate3.Text)
         strYearTerminated = CDbl(txtYearTerminated3.Text)
         Dim pvTV As Double
-        pvTV = CDbl(CStr(strTV / (1 + strDiscountRate) ^ (strYearTerminated - 1)))
+        pvTV = strTV / (1 + strDiscountRate) ^ (strYearTerminated - 1)
         lblTerminalValue3.Text = pvTV.ToString("c")
     End Sub
 
@@ -517,7 +517,7 @@ Partial Public Class MBACalc
         strRnominal = CDbl(txtRnominal2.Text)
         strRinflation = CDbl(txtRinflation2.Text)
         Dim rR As Double
-        rR = CDbl(CStr((1 + strRnominal) / (1 + strRinflation) - 1))
+        rR = (1 + strRnominal) / (1 + strRinflation) - 1
         Label6.Text = Format(rR, "###,#0.00 %")
     End Sub
 
@@ -538,7 +538,7 @@ Partial Public Class MBACalc
         strAnnualDividend = CDbl(txtAnnualDividend.Text)
         strEarningsPerShare = CDbl(txtEarningsPerShare.Text)
         Dim pR As Double
-        pR = CDbl(CStr(strAnnualDividend / strEarningsPerShare))
+        pR = strAnnualDividend / strEarningsPerShare
         lblPayoutRatio.Text = Format(pR, "###,#0.00 %")
     End Sub
 
@@ -560,7 +560,7 @@ Partial Public Class MBACalc
         strEPS = CDbl(txtDividendCoverEPS.Text)
         strDPS = CDbl(txtDividendCoverDPS.Text)
         Dim dC As Double
-        dC = CDbl(CStr(strEPS / strDPS))
+        dC = strEPS / strDPS
         lblDividendCover.Text = Format(dC, "###,#0.00 ")
     End Sub
 
@@ -584,7 +584,7 @@ Partial Public Class MBACalc
         strCMarket = CDbl(txtCMarket4.Text)
         strBMarket = CDbl(txtBMarket4.Text)
         Dim rOR As Double
-        rOR = CDbl(CStr((strDiv + strCMarket - strBMarket) / strBMarket))
+        rOR = (strDiv + strCMarket - strBMarket) / strBMarket
         lblRateOFReturn4.Text = Format(rOR, "###,#0.00 %")
     End Sub
 
@@ -610,7 +610,7 @@ Partial Public Class MBACalc
         strSDi = CDbl(txtSDi.Text)
         strSDp = CDbl(txtSDp.Text)
         Dim eRp As Double
-        eRp = CDbl(CStr(strRf + (strERi - strRf) / strSDi * strSDp))
+        eRp = strRf + (strERi - strRf) / strSDi * strSDp
         lblPortfolioReturn1.Text = Format(eRp, "###,#0.00 %")
     End Sub
 
@@ -634,7 +634,7 @@ Partial Public Class MBACalc
         strBeta = CDbl(txtBeta2.Text)
         strRm = CDbl(txtRm2.Text)
         Dim eRi As Double
-        eRi = CDbl(CStr(strRf + strBeta * (strRm - strRf)))
+        eRi = strRf + strBeta * (strRm - strRf)
         lblExpectedRate2.Text = Format(eRi, "###,#0.00 %")
     End Sub
 
@@ -657,7 +657,7 @@ Partial Public Class MBACalc
         strTXbracket = CDbl(txtTXbracket.Text)
         Dim tEY As Double
         ' A bracket of exactly 1 makes the divisor zero.
-        tEY = CDbl(CStr(strTFRate / (1 - strTXbracket)))
+        tEY = strTFRate / (1 - strTXbracket)
         lblTXEquivalent.Text = Format(tEY, "###,#0.00 %")
     End Sub
 
@@ -679,7 +679,7 @@ Partial Public Class MBACalc
         strROR = CDbl(txtROR2.Text)
         strTXbracket = CDbl(txtTXbracket2.Text)
         Dim tFR As Double
-        tFR = CDbl(CStr(strROR * (1 - strTXbracket)))
+        tFR = strROR * (1 - strTXbracket)
         lblTXFreeEqvRate2.Text = Format(tFR, "###,#0.00 %")
     End Sub
 
@@ -700,7 +700,7 @@ Partial Public Class MBACalc
         strCouponRate = CDbl(txtCouponRate3.Text)
         strBondValue = CDbl(txtBondValue3.Text)
         Dim cP As Double
-        cP = CDbl(CStr(strCouponRate * strBondValue))
+        cP = strCouponRate * strBondValue
         lblCouponPmt3.Text = cP.ToString("c")
     End Sub
 
@@ -721,7 +721,7 @@ Partial Public Class MBACalc
         strCouponPayment = CDbl(txtCouponPayment.Text)
         strBondValue = CDbl(txtBondValue.Text)
         Dim cY As Double
-        cY = CDbl(CStr(strCouponPayment / strBondValue))
+        cY = strCouponPayment / strBondValue
         lblCurrentBondYield.Text = Format(cY, "###,#0.00 %")
     End Sub
 
@@ -745,7 +745,7 @@ Partial Public Class MBACalc
         strRF = CDbl(txtRFOptions2.Text)
         strYears = CDbl(txtYearsOption2.Text)
         Dim bE As Double
-        bE = CDbl(CStr(strStrike / (1 + strRF) ^ strYears))
+        bE = strStrike / (1 + strRF) ^ strYears
         lblBondValue2.Text = bE.ToString("c")
     End Sub
 
