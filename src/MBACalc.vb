@@ -18,14 +18,14 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strCost As Double
-        Dim strGrossMargin As Double
-        strCost = CDbl(txtCost.Text)
-        strGrossMargin = CDbl(txtGrossMargin.Text)
+        Dim cost As Double
+        Dim grossMargin As Double
+        cost = CDbl(txtCost.Text)
+        grossMargin = CDbl(txtGrossMargin.Text)
         Dim sellingPrice As Double
         ' A margin of exactly 1 makes the divisor zero. With a positive cost, margins above 1 give
         ' a negative price.
-        sellingPrice = strCost / (1 - strGrossMargin)
+        sellingPrice = cost / (1 - grossMargin)
         ' The "c" format takes the currency symbol and number of decimals from the current
         ' culture.
         lblSellingPrice.Text = sellingPrice.ToString("c")
@@ -44,13 +44,13 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strCogm As Double
-        Dim strSpgm As Double
-        strCogm = CDbl(txtCogm.Text)
-        strSpgm = CDbl(txtSpgm.Text)
+        Dim cost As Double
+        Dim sellingPrice As Double
+        cost = CDbl(txtCogm.Text)
+        sellingPrice = CDbl(txtSpgm.Text)
         Dim grossMargin As Double
         ' A selling price of zero makes the divisor zero.
-        grossMargin = (strSpgm - strCogm) / strSpgm
+        grossMargin = (sellingPrice - cost) / sellingPrice
         ' The % in the pattern multiplies by 100, so 0.4 displays as "40.00 %".
         lblGm.Text = Format(grossMargin, "###,#0.00 %")
     End Sub
@@ -68,14 +68,14 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strSpmu As Double
-        Dim strComu As Double
-        strSpmu = CDbl(txtSpmu.Text)
-        strComu = CDbl(txtComu.Text)
-        Dim Sgm As Double
+        Dim sellingPrice As Double
+        Dim cost As Double
+        sellingPrice = CDbl(txtSpmu.Text)
+        cost = CDbl(txtComu.Text)
+        Dim markup As Double
         ' A cost of zero makes the divisor zero.
-        Sgm = (strSpmu - strComu) / strComu
-        lblSpmu.Text = Format(Sgm, "###,#0.00 %")
+        markup = (sellingPrice - cost) / cost
+        lblSpmu.Text = Format(markup, "###,#0.00 %")
     End Sub
 
     ''' <summary>
@@ -91,12 +91,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strMarkup As Double
-        Dim strCost As Double
-        strMarkup = CDbl(txtMarkup4.Text)
-        strCost = CDbl(txtCost4.Text)
+        Dim markup As Double
+        Dim cost As Double
+        markup = CDbl(txtMarkup4.Text)
+        cost = CDbl(txtCost4.Text)
         Dim sP As Double
-        sP = strCost * (1 + strMarkup)
+        sP = cost * (1 + markup)
         lblSP4.Text = sP.ToString("c")
     End Sub
 
@@ -113,16 +113,16 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strFixedCost As Double
-        Dim strUnitSellingPrice As Double
-        Dim strVariableCost As Double
-        strFixedCost = CDbl(txtFixedCost5.Text)
-        strUnitSellingPrice = CDbl(txtUnitSellingPrice5.Text)
-        strVariableCost = CDbl(txtVariableCost5.Text)
+        Dim fixedCost As Double
+        Dim unitSellingPrice As Double
+        Dim variableCost As Double
+        fixedCost = CDbl(txtFixedCost5.Text)
+        unitSellingPrice = CDbl(txtUnitSellingPrice5.Text)
+        variableCost = CDbl(txtVariableCost5.Text)
         Dim vBE As Double
         ' A price equal to the variable cost makes the divisor zero. A price below it gives a
         ' negative volume.
-        vBE = strFixedCost / (strUnitSellingPrice - strVariableCost)
+        vBE = fixedCost / (unitSellingPrice - variableCost)
         lblVolume.Text = Format(vBE, "###,#0.00")
     End Sub
 
@@ -139,15 +139,15 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strVariableCosts As Double
-        Dim strUnits As Double
-        Dim strFixedCosts As Double
-        strVariableCosts = CDbl(txtVariableCosts6.Text)
-        strUnits = CDbl(txtUnits6.Text)
-        strFixedCosts = CDbl(txtFixedCosts6.Text)
+        Dim variableCosts As Double
+        Dim units As Double
+        Dim fixedCosts As Double
+        variableCosts = CDbl(txtVariableCosts6.Text)
+        units = CDbl(txtUnits6.Text)
+        fixedCosts = CDbl(txtFixedCosts6.Text)
         Dim uC As Double
         ' A unit count of zero makes the divisor zero.
-        uC = strVariableCosts + (strFixedCosts / strUnits)
+        uC = variableCosts + (fixedCosts / units)
         lblUnitCost6.Text = uC.ToString("C")
     End Sub
 
@@ -164,12 +164,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strCurrentLiabilities As Double
-        Dim strCurrentAssets As Double
-        strCurrentLiabilities = CDbl(txtCurrentLiabilities.Text)
-        strCurrentAssets = CDbl(txtCurrentAssets1.Text)
+        Dim currentLiabilities As Double
+        Dim currentAssets As Double
+        currentLiabilities = CDbl(txtCurrentLiabilities.Text)
+        currentAssets = CDbl(txtCurrentAssets1.Text)
         Dim cR As Double
-        cR = strCurrentAssets / strCurrentLiabilities
+        cR = currentAssets / currentLiabilities
         ' The pattern ends in a space, so the shown text carries a trailing blank.
         lblCurrentRatio1.Text = Format(cR, "###,#0.00 ")
     End Sub
@@ -183,12 +183,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strLiquidAssets As Double
-        Dim strCurLiab As Double
-        strLiquidAssets = CDbl(txtLiquidAssets2.Text)
-        strCurLiab = CDbl(txtCurLiab2.Text)
+        Dim liquidAssets As Double
+        Dim currentLiabilities As Double
+        liquidAssets = CDbl(txtLiquidAssets2.Text)
+        currentLiabilities = CDbl(txtCurLiab2.Text)
         Dim qR As Double
-        qR = strLiquidAssets / strCurLiab
+        qR = liquidAssets / currentLiabilities
         lblQuickRatio2.Text = Format(qR, "###,#0.00 ")
     End Sub
 
@@ -204,13 +204,13 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strCs As Double
-        Dim strAVG As Double
-        strCs = CDbl(txtCashFlowOperations3.Text)
-        strAVG = CDbl(txtAveCurrentLiabilities3.Text)
-        Dim flo As Double
-        flo = strCs / strAVG
-        lblCfo3.Text = Format(flo, "###,#0.00 ")
+        Dim cashFlowOperations As Double
+        Dim aveCurrentLiabilities As Double
+        cashFlowOperations = CDbl(txtCashFlowOperations3.Text)
+        aveCurrentLiabilities = CDbl(txtAveCurrentLiabilities3.Text)
+        Dim cashFlowToCurrentLiabilities As Double
+        cashFlowToCurrentLiabilities = cashFlowOperations / aveCurrentLiabilities
+        lblCfo3.Text = Format(cashFlowToCurrentLiabilities, "###,#0.00 ")
     End Sub
 
     ''' <summary>
@@ -225,12 +225,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strTLS As Double
-        Dim strEqu As Double
+        Dim totalLiabilities As Double
+        Dim equity As Double
         Dim rD As Double
-        strTLS = CDbl(txtTotalLiabilities4.Text)
-        strEqu = CDbl(txtEQ4.Text)
-        rD = strTLS / strEqu
+        totalLiabilities = CDbl(txtTotalLiabilities4.Text)
+        equity = CDbl(txtEQ4.Text)
+        rD = totalLiabilities / equity
         lblDebtEquityRatio.Text = Format(rD, "###,#0.00 ")
     End Sub
 
@@ -246,13 +246,13 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strCO As Double
-        Dim strTLC As Double
-        Dim sov As Double
-        strCO = CDbl(txtCashOperations5.Text)
-        strTLC = CDbl(txtTotalLiabilities5.Text)
-        sov = strCO / strTLC
-        lblCFO5.Text = Format(sov, "###,#0.00 ")
+        Dim cashOperations As Double
+        Dim totalLiabilities As Double
+        Dim cashFlowToTotalLiabilities As Double
+        cashOperations = CDbl(txtCashOperations5.Text)
+        totalLiabilities = CDbl(txtTotalLiabilities5.Text)
+        cashFlowToTotalLiabilities = cashOperations / totalLiabilities
+        lblCFO5.Text = Format(cashFlowToTotalLiabilities, "###,#0.00 ")
     End Sub
 
     Private Sub btnCFOExpenditures_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCFOExpenditures.Click
@@ -359,18 +359,18 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strInventory As Double
-        Dim strAcctsRec As Double
-        Dim strOAssets As Double
-        Dim strAcctsPayable As Double
-        Dim strOCLiabilities As Double
-        strInventory = CDbl(txtInventory1.Text)
-        strAcctsRec = CDbl(txtAcctsRec1.Text)
-        strOAssets = CDbl(txtOAssets1.Text)
-        strAcctsPayable = CDbl(txtAcctsPayable1.Text)
-        strOCLiabilities = CDbl(txtOCLiabilities1.Text)
+        Dim inventory As Double
+        Dim acctsRec As Double
+        Dim otherAssets As Double
+        Dim acctsPayable As Double
+        Dim otherLiabilities As Double
+        inventory = CDbl(txtInventory1.Text)
+        acctsRec = CDbl(txtAcctsRec1.Text)
+        otherAssets = CDbl(txtOAssets1.Text)
+        acctsPayable = CDbl(txtAcctsPayable1.Text)
+        otherLiabilities = CDbl(txtOCLiabilities1.Text)
         Dim nWC As Double
-        nWC = strInventory + strAcctsRec + strOAssets - strAcctsPayable - strOCLiabilities
+        nWC = inventory + acctsRec + otherAssets - acctsPayable - otherLiabilities
         lblNWC1.Text = nWC.ToString("c")
     End Sub
 
@@ -387,20 +387,20 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strEBIT As Double
-        Dim strTaxRate As Double
-        Dim strDepreciation As Double
-        Dim strNonCash As Double
-        Dim strCapEx As Double
-        Dim strChangCashFlow As Double
-        strEBIT = CDbl(txtEBIT22.Text)
-        strTaxRate = CDbl(txtTaXRate3.Text)
-        strDepreciation = CDbl(txtDepreciation2.Text)
-        strNonCash = CDbl(txtNonCash2.Text)
-        strCapEx = CDbl(txtCapEx2.Text)
-        strChangCashFlow = CDbl(txtChangCashFlow2.Text)
+        Dim ebit As Double
+        Dim taxRate As Double
+        Dim depreciation As Double
+        Dim nonCash As Double
+        Dim capEx As Double
+        Dim changeCashFlow As Double
+        ebit = CDbl(txtEBIT22.Text)
+        taxRate = CDbl(txtTaXRate3.Text)
+        depreciation = CDbl(txtDepreciation2.Text)
+        nonCash = CDbl(txtNonCash2.Text)
+        capEx = CDbl(txtCapEx2.Text)
+        changeCashFlow = CDbl(txtChangCashFlow2.Text)
         Dim fCF As Double
-        fCF = strEBIT * (1 - strTaxRate) + strDepreciation + strNonCash - strCapEx - strChangCashFlow
+        fCF = ebit * (1 - taxRate) + depreciation + nonCash - capEx - changeCashFlow
         lblFreeCashFLow2.Text = fCF.ToString("c")
     End Sub
 
@@ -417,18 +417,18 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strTax As Double
-        Dim strRevenue As Double
-        Dim strExpense As Double
-        Dim strInvestments As Double
-        Dim strDepreciation As Double
-        strTax = CDbl(txtTax3.Text)
-        strRevenue = CDbl(txtRevenue3.Text)
-        strExpense = CDbl(txtExpense3.Text)
-        strInvestments = CDbl(txtInvestments3.Text)
-        strDepreciation = CDbl(txtDepreciation3.Text)
+        Dim taxRate As Double
+        Dim revenue As Double
+        Dim expense As Double
+        Dim investments As Double
+        Dim depreciation As Double
+        taxRate = CDbl(txtTax3.Text)
+        revenue = CDbl(txtRevenue3.Text)
+        expense = CDbl(txtExpense3.Text)
+        investments = CDbl(txtInvestments3.Text)
+        depreciation = CDbl(txtDepreciation3.Text)
         Dim oCF As Double
-        oCF = (1 - strTax) * (strRevenue - strExpense) - strInvestments + strTax * strDepreciation
+        oCF = (1 - taxRate) * (revenue - expense) - investments + taxRate * depreciation
         lblOperatingCashFlow3.Text = oCF.ToString("c")
     End Sub
 
@@ -444,13 +444,13 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strExpAmt As Double
-        Dim strYear As Double
-        strExpAmt = CDbl(txtExpAmt5.Text)
-        strYear = CDbl(txtYear5.Text)
+        Dim amount As Double
+        Dim years As Double
+        amount = CDbl(txtExpAmt5.Text)
+        years = CDbl(txtYear5.Text)
         Dim dA As Double
         ' Zero years makes the divisor zero.
-        dA = strExpAmt / strYear
+        dA = amount / years
         lblDepreciatedAmount5.Text = dA.ToString("c")
     End Sub
 
@@ -466,12 +466,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strDepreciation As Double
-        Dim strTaxRate As Double
-        strDepreciation = CDbl(txtDepreciation6.Text)
-        strTaxRate = CDbl(txtTaxRate6.Text)
+        Dim depreciation As Double
+        Dim taxRate As Double
+        depreciation = CDbl(txtDepreciation6.Text)
+        taxRate = CDbl(txtTaxRate6.Text)
         Dim tS As Double
-        tS = strDepreciation * strTaxRate
+        tS = depreciation * taxRate
         lblTaxShield6.Text = tS.ToString("c")
     End Sub
 
@@ -488,14 +488,14 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strTV As Double
-        Dim strDiscountRate As Double
-        Dim strYearTerminated As Double
-        strTV = CDbl(txtTV3.Text)
-        strDiscountRate = CDbl(txtDiscountRate3.Text)
-        strYearTerminated = CDbl(txtYearTerminated3.Text)
+        Dim terminalValue As Double
+        Dim discountRate As Double
+        Dim yearTerminated As Double
+        terminalValue = CDbl(txtTV3.Text)
+        discountRate = CDbl(txtDiscountRate3.Text)
+        yearTerminated = CDbl(txtYearTerminated3.Text)
         Dim pvTV As Double
-        pvTV = strTV / (1 + strDiscountRate) ^ (strYearTerminated - 1)
+        pvTV = terminalValue / (1 + discountRate) ^ (yearTerminated - 1)
         lblTerminalValue3.Text = pvTV.ToString("c")
     End Sub
 
@@ -512,12 +512,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strRnominal As Double
-        Dim strRinflation As Double
-        strRnominal = CDbl(txtRnominal2.Text)
-        strRinflation = CDbl(txtRinflation2.Text)
+        Dim nominalRate As Double
+        Dim inflationRate As Double
+        nominalRate = CDbl(txtRnominal2.Text)
+        inflationRate = CDbl(txtRinflation2.Text)
         Dim rR As Double
-        rR = (1 + strRnominal) / (1 + strRinflation) - 1
+        rR = (1 + nominalRate) / (1 + inflationRate) - 1
         Label6.Text = Format(rR, "###,#0.00 %")
     End Sub
 
@@ -533,12 +533,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strAnnualDividend As Double
-        Dim strEarningsPerShare As Double
-        strAnnualDividend = CDbl(txtAnnualDividend.Text)
-        strEarningsPerShare = CDbl(txtEarningsPerShare.Text)
+        Dim annualDividend As Double
+        Dim earningsPerShare As Double
+        annualDividend = CDbl(txtAnnualDividend.Text)
+        earningsPerShare = CDbl(txtEarningsPerShare.Text)
         Dim pR As Double
-        pR = strAnnualDividend / strEarningsPerShare
+        pR = annualDividend / earningsPerShare
         lblPayoutRatio.Text = Format(pR, "###,#0.00 %")
     End Sub
 
@@ -555,12 +555,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strEPS As Double
-        Dim strDPS As Double
-        strEPS = CDbl(txtDividendCoverEPS.Text)
-        strDPS = CDbl(txtDividendCoverDPS.Text)
+        Dim earningsPerShare As Double
+        Dim dividendPerShare As Double
+        earningsPerShare = CDbl(txtDividendCoverEPS.Text)
+        dividendPerShare = CDbl(txtDividendCoverDPS.Text)
         Dim dC As Double
-        dC = strEPS / strDPS
+        dC = earningsPerShare / dividendPerShare
         lblDividendCover.Text = Format(dC, "###,#0.00 ")
     End Sub
 
@@ -577,14 +577,14 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strDiv As Double
-        Dim strCMarket As Double
-        Dim strBMarket As Double
-        strDiv = CDbl(txtDiv4.Text)
-        strCMarket = CDbl(txtCMarket4.Text)
-        strBMarket = CDbl(txtBMarket4.Text)
+        Dim dividend As Double
+        Dim currentMarketValue As Double
+        Dim beginningMarketValue As Double
+        dividend = CDbl(txtDiv4.Text)
+        currentMarketValue = CDbl(txtCMarket4.Text)
+        beginningMarketValue = CDbl(txtBMarket4.Text)
         Dim rOR As Double
-        rOR = (strDiv + strCMarket - strBMarket) / strBMarket
+        rOR = (dividend + currentMarketValue - beginningMarketValue) / beginningMarketValue
         lblRateOFReturn4.Text = Format(rOR, "###,#0.00 %")
     End Sub
 
@@ -601,16 +601,16 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strRf As Double
-        Dim strERi As Double
-        Dim strSDi As Double
-        Dim strSDp As Double
-        strRf = CDbl(txtRf1.Text)
-        strERi = CDbl(txtERi1.Text)
-        strSDi = CDbl(txtSDi.Text)
-        strSDp = CDbl(txtSDp.Text)
+        Dim rf As Double
+        Dim eRi As Double
+        Dim sdi As Double
+        Dim sdp As Double
+        rf = CDbl(txtRf1.Text)
+        eRi = CDbl(txtERi1.Text)
+        sdi = CDbl(txtSDi.Text)
+        sdp = CDbl(txtSDp.Text)
         Dim eRp As Double
-        eRp = strRf + (strERi - strRf) / strSDi * strSDp
+        eRp = rf + (eRi - rf) / sdi * sdp
         lblPortfolioReturn1.Text = Format(eRp, "###,#0.00 %")
     End Sub
 
@@ -627,14 +627,14 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strRf As Double
-        Dim strBeta As Double
-        Dim strRm As Double
-        strRf = CDbl(txtRf2.Text)
-        strBeta = CDbl(txtBeta2.Text)
-        strRm = CDbl(txtRm2.Text)
+        Dim rf As Double
+        Dim beta As Double
+        Dim rm As Double
+        rf = CDbl(txtRf2.Text)
+        beta = CDbl(txtBeta2.Text)
+        rm = CDbl(txtRm2.Text)
         Dim eRi As Double
-        eRi = strRf + strBeta * (strRm - strRf)
+        eRi = rf + beta * (rm - rf)
         lblExpectedRate2.Text = Format(eRi, "###,#0.00 %")
     End Sub
 
@@ -651,13 +651,13 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strTFRate As Double
-        Dim strTXbracket As Double
-        strTFRate = CDbl(txtTFRAte.Text)
-        strTXbracket = CDbl(txtTXbracket.Text)
+        Dim taxFreeRate As Double
+        Dim taxBracket As Double
+        taxFreeRate = CDbl(txtTFRAte.Text)
+        taxBracket = CDbl(txtTXbracket.Text)
         Dim tEY As Double
         ' A bracket of exactly 1 makes the divisor zero.
-        tEY = strTFRate / (1 - strTXbracket)
+        tEY = taxFreeRate / (1 - taxBracket)
         lblTXEquivalent.Text = Format(tEY, "###,#0.00 %")
     End Sub
 
@@ -674,12 +674,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strROR As Double
-        Dim strTXbracket As Double
-        strROR = CDbl(txtROR2.Text)
-        strTXbracket = CDbl(txtTXbracket2.Text)
+        Dim rateOfReturn As Double
+        Dim taxBracket As Double
+        rateOfReturn = CDbl(txtROR2.Text)
+        taxBracket = CDbl(txtTXbracket2.Text)
         Dim tFR As Double
-        tFR = strROR * (1 - strTXbracket)
+        tFR = rateOfReturn * (1 - taxBracket)
         lblTXFreeEqvRate2.Text = Format(tFR, "###,#0.00 %")
     End Sub
 
@@ -695,12 +695,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strCouponRate As Double
-        Dim strBondValue As Double
-        strCouponRate = CDbl(txtCouponRate3.Text)
-        strBondValue = CDbl(txtBondValue3.Text)
+        Dim couponRate As Double
+        Dim bondValue As Double
+        couponRate = CDbl(txtCouponRate3.Text)
+        bondValue = CDbl(txtBondValue3.Text)
         Dim cP As Double
-        cP = strCouponRate * strBondValue
+        cP = couponRate * bondValue
         lblCouponPmt3.Text = cP.ToString("c")
     End Sub
 
@@ -716,12 +716,12 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strCouponPayment As Double
-        Dim strBondValue As Double
-        strCouponPayment = CDbl(txtCouponPayment.Text)
-        strBondValue = CDbl(txtBondValue.Text)
+        Dim couponPayment As Double
+        Dim bondValue As Double
+        couponPayment = CDbl(txtCouponPayment.Text)
+        bondValue = CDbl(txtBondValue.Text)
         Dim cY As Double
-        cY = strCouponPayment / strBondValue
+        cY = couponPayment / bondValue
         lblCurrentBondYield.Text = Format(cY, "###,#0.00 %")
     End Sub
 
@@ -738,14 +738,14 @@ Partial Public Class MBACalc
             MsgBox("Enter Numbers only")
             Exit Sub
         End If
-        Dim strStrike As Double
-        Dim strRF As Double
-        Dim strYears As Double
-        strStrike = CDbl(txtStrike2.Text)
-        strRF = CDbl(txtRFOptions2.Text)
-        strYears = CDbl(txtYearsOption2.Text)
+        Dim strike As Double
+        Dim rf As Double
+        Dim years As Double
+        strike = CDbl(txtStrike2.Text)
+        rf = CDbl(txtRFOptions2.Text)
+        years = CDbl(txtYearsOption2.Text)
         Dim bE As Double
-        bE = strStrike / (1 + strRF) ^ strYears
+        bE = strike / (1 + rf) ^ years
         lblBondValue2.Text = bE.ToString("c")
     End Sub
 
