@@ -934,7 +934,7 @@ Partial Class MBACalc
         Me.Efficiency.Controls.Add(Me.TextBox93)
         Me.Efficiency.Controls.Add(Me.txtAccRevTurn1)
         Me.Efficiency.Controls.Add(Me.btnInventoryTurnover2)
-        Me.Efficiency.Controls.Add(Me.btnAveAP3)
+        Me.Efficiency.Controls.Add(Me.btnlblAveAP3)
         Me.Efficiency.Controls.Add(Me.btnDaysOutstanding)
         Me.Efficiency.Controls.Add(Me.btnInventoryHeldRatio5)
         Me.Efficiency.Controls.Add(Me.btnDaysAccountsPayableOutstanding6)
@@ -1061,15 +1061,15 @@ Partial Class MBACalc
         Me.btnInventoryTurnover2.Text = "Calculate"
         Me.btnInventoryTurnover2.UseVisualStyleBackColor = False
         '
-        'btnAveAP3
+        'btnlblAveAP3
         '
-        Me.btnAveAP3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.btnAveAP3.Location = New System.Drawing.Point(393, 180)
-        Me.btnAveAP3.Name = "btnAveAP3"
-        Me.btnAveAP3.Size = New System.Drawing.Size(75, 23)
-        Me.btnAveAP3.TabIndex = 9
-        Me.btnAveAP3.Text = "Calculate"
-        Me.btnAveAP3.UseVisualStyleBackColor = False
+        Me.btnlblAveAP3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.btnlblAveAP3.Location = New System.Drawing.Point(393, 180)
+        Me.btnlblAveAP3.Name = "btnlblAveAP3"
+        Me.btnlblAveAP3.Size = New System.Drawing.Size(75, 23)
+        Me.btnlblAveAP3.TabIndex = 9
+        Me.btnlblAveAP3.Text = "Calculate"
+        Me.btnlblAveAP3.UseVisualStyleBackColor = False
         '
         'btnDaysOutstanding
         '

@@ -166,7 +166,7 @@ Partial Class MBACalc
     Friend WithEvents TextBox93 As System.Windows.Forms.TextBox
     Friend WithEvents txtAccRevTurn1 As System.Windows.Forms.TextBox
     Friend WithEvents btnInventoryTurnover2 As System.Windows.Forms.Button
-    Friend WithEvents btnAveAP3 As System.Windows.Forms.Button
+    Friend WithEvents btnlblAveAP3 As System.Windows.Forms.Button
     Friend WithEvents btnDaysOutstanding As System.Windows.Forms.Button
     Friend WithEvents btnInventoryHeldRatio5 As System.Windows.Forms.Button
     Friend WithEvents btnDaysAccountsPayableOutstanding6 As System.Windows.Forms.Button
@@ -276,7 +276,7 @@ Partial Class MBACalc
     Friend WithEvents TextBox123 As System.Windows.Forms.TextBox
     Friend WithEvents lblPerpetuity3 As System.Windows.Forms.Label
     Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
-    Friend WithEvents btnPerpetuity3 As System.Windows.Forms.Button
+    Friend WithEvents btnlblPerpetuity3 As System.Windows.Forms.Button
     Friend WithEvents TextBox128 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
     Friend WithEvents btnPVAnnuity5 As System.Windows.Forms.Button

@@ -202,15 +202,15 @@ Partial Class MBACalc
         Me.TextBox129.TabStop = False
         Me.TextBox129.Text = "Perpetuity"
         '
-        'btnPerpetuity3
+        'btnlblPerpetuity3
         '
-        Me.btnPerpetuity3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.btnPerpetuity3.Location = New System.Drawing.Point(423, 130)
-        Me.btnPerpetuity3.Name = "btnPerpetuity3"
-        Me.btnPerpetuity3.Size = New System.Drawing.Size(75, 23)
-        Me.btnPerpetuity3.TabIndex = 11
-        Me.btnPerpetuity3.Text = "Calculate"
-        Me.btnPerpetuity3.UseVisualStyleBackColor = False
+        Me.btnlblPerpetuity3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.btnlblPerpetuity3.Location = New System.Drawing.Point(423, 130)
+        Me.btnlblPerpetuity3.Name = "btnlblPerpetuity3"
+        Me.btnlblPerpetuity3.Size = New System.Drawing.Size(75, 23)
+        Me.btnlblPerpetuity3.TabIndex = 11
+        Me.btnlblPerpetuity3.Text = "Calculate"
+        Me.btnlblPerpetuity3.UseVisualStyleBackColor = False
         '
         'TextBox128
         '

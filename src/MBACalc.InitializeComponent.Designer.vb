@@ -50,7 +50,7 @@ Partial Public Class MBACalc
         Me.TextBox115 = New System.Windows.Forms.TextBox
         Me.lblPerpetuity3 = New System.Windows.Forms.Label
         Me.TextBox129 = New System.Windows.Forms.TextBox
-        Me.btnPerpetuity3 = New System.Windows.Forms.Button
+        Me.btnlblPerpetuity3 = New System.Windows.Forms.Button
         Me.TextBox128 = New System.Windows.Forms.TextBox
         Me.TextBox127 = New System.Windows.Forms.TextBox
         Me.TextBox126 = New System.Windows.Forms.TextBox
@@ -332,7 +332,7 @@ Partial Public Class MBACalc
         Me.TextBox93 = New System.Windows.Forms.TextBox
         Me.txtAccRevTurn1 = New System.Windows.Forms.TextBox
         Me.btnInventoryTurnover2 = New System.Windows.Forms.Button
-        Me.btnAveAP3 = New System.Windows.Forms.Button
+        Me.btnlblAveAP3 = New System.Windows.Forms.Button
         Me.btnDaysOutstanding = New System.Windows.Forms.Button
         Me.btnInventoryHeldRatio5 = New System.Windows.Forms.Button
         Me.btnDaysAccountsPayableOutstanding6 = New System.Windows.Forms.Button
@@ -765,7 +765,7 @@ Partial Public Class MBACalc
         Me.Finance1.Controls.Add(Me.TextBox115)
         Me.Finance1.Controls.Add(Me.lblPerpetuity3)
         Me.Finance1.Controls.Add(Me.TextBox129)
-        Me.Finance1.Controls.Add(Me.btnPerpetuity3)
+        Me.Finance1.Controls.Add(Me.btnlblPerpetuity3)
         Me.Finance1.Controls.Add(Me.TextBox128)
         Me.Finance1.Controls.Add(Me.TextBox127)
         Me.Finance1.Controls.Add(Me.TextBox126)

@@ -278,7 +278,7 @@ Partial Public Class MBACalc
         System.Diagnostics.Process.Start("C:\Elvetia\ad.htm")
     End Sub
 
-    Private Sub btnAveAP3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAveAP3.Click
+    Private Sub btnlblAveAP3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlblAveAP3.Click
         System.Diagnostics.Process.Start("C:\Elvetia\ad.htm")
     End Sub
 
@@ -322,7 +322,7 @@ Partial Public Class MBACalc
         System.Diagnostics.Process.Start("C:\Elvetia\ad.htm")
     End Sub
 
-    Private Sub btnPerpetuity3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPerpetuity3.Click
+    Private Sub btnlblPerpetuity3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlblPerpetuity3.Click
         System.Diagnostics.Process.Start("C:\Elvetia\ad.htm")
     End Sub
 

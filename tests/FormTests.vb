@@ -139,7 +139,7 @@ Public Class FormTests
     <InlineData("btnBurden", "ad.htm")>
     <InlineData("btnAccountsReceivableTurnover1", "ad.htm")>
     <InlineData("btnInventoryTurnover2", "ad.htm")>
-    <InlineData("btnAveAP3", "ad.htm")>
+    <InlineData("btnlblAveAP3", "ad.htm")>
     <InlineData("btnDaysOutstanding", "ad.htm")>
     <InlineData("btnInventoryHeldRatio5", "ad.htm")>
     <InlineData("btnDaysAccountsPayableOutstanding6", "ad.htm")>
@@ -150,7 +150,7 @@ Public Class FormTests
     <InlineData("btnEarningsPerShare5", "ad.htm")>
     <InlineData("btnPresentValue1", "ad.htm")>
     <InlineData("btnFutureValue2", "ad.htm")>
-    <InlineData("btnPerpetuity3", "ad.htm")>
+    <InlineData("btnlblPerpetuity3", "ad.htm")>
     <InlineData("btnAmount4", "ad.htm")>
     <InlineData("btnPVAnnuity5", "ad.htm")>
     <InlineData("btnAnnuityAmount6", "ad.htm")>
